@@ -1,0 +1,53 @@
+Imports System.Windows.Forms
+Imports AddIns.Interfaces
+
+''' <summary>
+''' The example host's command line:
+'''   list                                   every add-in: name, type, suffix, long format name
+'''   process addin source destination       converts one file (the player add-in opens its window)
+'''   config addin | about addin             opens the add-in's config dialog or About box
+''' where addin is an add-in's suffix (als, mp3, ...) or class name. It returns when the
+''' add-in's windows are closed.
+''' </summary>
+Module Program
+
+    Function Main(ByVal args() As String) As Integer
+        Dim host As New Host()
+        If args.Length = 0 OrElse args(0) = "list" Then
+            For Each addIn As IPlugin In host.LoadAddIns()
+                Console.WriteLine(addIn.GetType().Name & " | " & addIn.Name & " | " & addIn.TypeOfAddIn() &
+                                  " | " & addIn.GetSuffix() & " | " & addIn.GetFormatLong())
+            Next
+            Return 0
+        End If
+        Dim plugin As IPlugin = If(args.Length > 1, host.Find(args(1)), Nothing)
+        If plugin Is Nothing Then
+            Console.Error.WriteLine("usage: AddInHost [list | process addin source destination | config addin | about addin]")
+            Return 2
+        End If
+        Select Case args(0)
+            Case "process"
+                plugin.strSourceFile = args(2)
+                plugin.strDestinationFile = args(3)
+                Console.WriteLine("processFile: " & plugin.processFile())
+                Console.WriteLine("destination: " & plugin.strDestinationFile)
+            Case "config"
+                plugin.ShowConfig()
+            Case "about"
+                plugin.About()
+        End Select
+        WaitForWindows()
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' Keeps the program's message loop running while an add-in's modeless window is open.
+    ''' </summary>
+    Private Sub WaitForWindows()
+        Do While Application.OpenForms.Count > 0
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+End Module

@@ -1,0 +1,36 @@
+Imports AddIns.Interfaces
+Imports Xunit
+
+''' <summary>
+''' What every add-in offers the host: its description and its About box.
+''' </summary>
+Public Class FormatAddInTests
+
+    <Theory>
+    <InlineData("als", "CALRIRO GT MP4 Lossloss (ALS) Addin", "format", "MP4 Lossless Codec (ALS)")>
+    <InlineData("tta", "GermaniX Transcoder TTA AddIn", "format", "True Lossless Audio (TTA)")>
+    <InlineData("pac", "PelraVex Transcoder LPAC AddIn", "format", "LPAC Lossless Audio Codec (PAC)")>
+    <InlineData("mpc", "GermaniX Transcoder MusePack AddIn", "format", "MusePack Audio (MPC)")>
+    <InlineData("ape", "PelraVex Transcoder Monkeys Audio AddIn", "format", "Monkeys Lossless Audio (APE)")>
+    <InlineData("tak", "PelraVex Transcoder TAK AddIn", "format", "Tom's Lossless Audio (TAK)")>
+    Public Sub Info(ByVal suffix As String, ByVal name As String, ByVal type As String, ByVal formatLong As String)
+        Dim addIn As IPlugin = LoadAddIn(suffix)
+        Assert.Equal(New String() {name, type, suffix, formatLong},
+                     New String() {addIn.Name, addIn.TypeOfAddIn(), addIn.GetSuffix(), addIn.GetFormatLong()})
+    End Sub
+
+    <Theory>
+    <InlineData("als", "GermaniX Transcoder MP4 Lossless Addin")>
+    <InlineData("tta", "GermaniX Transcoder TTA Addin")>
+    <InlineData("pac", "PelraVex Transcoder LPAC Addin")>
+    <InlineData("mpc", "GermaniX Transcoder MusePack Addin")>
+    <InlineData("ape", "PelraVex Transcoder Monekys Audio Addin")>
+    <InlineData("tak", "PelraVex Transcoder TAK Addin")>
+    Public Sub About(ByVal suffix As String, ByVal title As String)
+        Dim addIn As IPlugin = LoadAddIn(suffix)
+        Dim text As String = MessageBoxes(AddressOf addIn.About).Single()
+        Assert.StartsWith(title & vbLf, text)
+        Assert.Contains("All rights reserved", text)
+    End Sub
+
+End Class

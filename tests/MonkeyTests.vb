@@ -1,0 +1,57 @@
+Imports System.IO
+Imports AddIns.Interfaces
+Imports Xunit
+
+Public Class MonkeyTests
+
+    ''' <summary>
+    ''' processFile first shows its command line in a message box; this returns that line.
+    ''' </summary>
+    Private Function Process(ByVal addIn As IPlugin) As String
+        Dim folder As String = NewFolder()
+        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
+        addIn.strDestinationFile = Path.Combine(folder, "a song.ape")
+        Dim args() As String = Nothing
+        Dim shown As List(Of String) = MessageBoxes(Sub() args = EncoderCalls(Sub() Assert.True(addIn.processFile())))
+        Assert.Equal({"mac.exe", addIn.strSourceFile, addIn.strDestinationFile}, args.Take(3))
+        Assert.True(IO.File.Exists(addIn.strDestinationFile))
+        Dim line As String = shown.Single()
+        Assert.StartsWith(AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "\Encoder\mac.exe """ & addIn.strSourceFile & """ """ & addIn.strDestinationFile & """ -c", line)
+        Assert.Equal(args(3), line.Substring(line.LastIndexOf(" "c) + 1))
+        Return args(3)
+    End Function
+
+    <Fact>
+    Public Sub ProcessShowsAndRunsTheCommandLine()
+        Assert.Equal("-c2000", Process(LoadAddIn("ape")))
+    End Sub
+
+    <Theory>
+    <InlineData("Fast", "-c1000")>
+    <InlineData("High", "-c3000")>
+    <InlineData("Extra High", "-c4000")>
+    <InlineData("Insane", "-c5000")>
+    <InlineData("typed text", "-c2000")>
+    Public Sub ConfigSavedChangesTheLevel(ByVal level As String, ByVal flag As String)
+        Dim addIn As IPlugin = LoadAddIn("ape")
+        addIn.ShowConfig()
+        Dim config As Windows.Forms.Form = OpenForm("config")
+        Assert.Equal("Normal", Child(config, "cmbMonkeyCompression").Text)
+        Child(config, "cmbMonkeyCompression").Text = level
+        Click(config, "btnOK")
+        config.Close()
+        Assert.Equal(flag, Process(addIn))
+    End Sub
+
+    <Fact>
+    Public Sub ConfigCancelKeepsTheLevel()
+        Dim addIn As IPlugin = LoadAddIn("ape")
+        addIn.ShowConfig()
+        Dim config As Windows.Forms.Form = OpenForm("config")
+        Child(config, "cmbMonkeyCompression").Text = "Insane"
+        Click(config, "btnCancel")
+        Assert.False(config.Visible)
+        Assert.Equal("-c2000", Process(addIn))
+    End Sub
+
+End Class

@@ -1,0 +1,24 @@
+Imports System.IO
+Imports AddIns.Interfaces
+Imports Xunit
+
+Public Class TtaTests
+
+    <Fact>
+    Public Sub ProcessRunsTheEncoderWithEachPathAsOneArgument()
+        Dim addIn As IPlugin = LoadAddIn("tta")
+        Dim folder As String = NewFolder()
+        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
+        addIn.strDestinationFile = Path.Combine(folder, "a song.tta")
+        Dim args() As String = EncoderCalls(Sub() Assert.True(addIn.processFile()))
+        Assert.Equal({"ttaenc.exe", "-e", addIn.strSourceFile, "-o", addIn.strDestinationFile}, args)
+        Assert.Equal("TTA1", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(addIn.strDestinationFile), 0, 4))
+    End Sub
+
+    <Fact>
+    Public Sub ConfigSaysThereIsNone()
+        Dim addIn As IPlugin = LoadAddIn("tta")
+        Assert.Equal({"No config possible."}, MessageBoxes(AddressOf addIn.ShowConfig))
+    End Sub
+
+End Class
