@@ -4,8 +4,10 @@ Imports AddIns.Interfaces
 ''' <summary>
 ''' The example host's command line:
 '''   list                                   every add-in: name, type, suffix, long format name
-'''   process addin source destination       converts one file (the player add-in opens its window)
+'''   process addin source [destination]     converts one file; the player add-in takes a
+'''                                          comma-separated list of files and opens its window
 '''   config addin | about addin             opens the add-in's config dialog or About box
+'''   decode source destination              turns a supported file into a WAV through the decoder library
 ''' where addin is an add-in's suffix (als, mp3, ...) or class name. It returns when the
 ''' add-in's windows are closed.
 ''' </summary>
@@ -20,15 +22,18 @@ Module Program
             Next
             Return 0
         End If
+        If args(0) = "decode" AndAlso args.Length = 3 Then
+            Return Decode(args(1), args(2))
+        End If
         Dim plugin As IPlugin = If(args.Length > 1, host.Find(args(1)), Nothing)
         If plugin Is Nothing Then
-            Console.Error.WriteLine("usage: AddInHost [list | process addin source destination | config addin | about addin]")
+            Console.Error.WriteLine("usage: AddInHost [list | process addin source [destination] | config addin | about addin | decode source destination]")
             Return 2
         End If
         Select Case args(0)
             Case "process"
                 plugin.strSourceFile = args(2)
-                plugin.strDestinationFile = args(3)
+                plugin.strDestinationFile = If(args.Length > 3, args(3), "")
                 Console.WriteLine("processFile: " & plugin.processFile())
                 Console.WriteLine("destination: " & plugin.strDestinationFile)
             Case "config"
@@ -38,6 +43,25 @@ Module Program
         End Select
         WaitForWindows()
         Return 0
+    End Function
+
+    ''' <summary>
+    ''' Prints the decoder's version and formats, then its progress while it decodes.
+    ''' </summary>
+    Private Function Decode(ByVal source As String, ByVal destination As String) As Integer
+        Dim decoder As New gx_decoder.Decoder()
+        Console.WriteLine("Decoder " & decoder.GetVersion() & ": " & New gx_decoder.clsDecoder().GetDecoderSupportedFormats())
+        Dim shown As Integer = -1
+        AddHandler decoder.fProgress, Sub(percent)
+                                          If percent <> shown Then Console.Write(percent & "% ")
+                                          shown = percent
+                                      End Sub
+        decoder.srcFile = source
+        decoder.desFile = destination
+        Dim result As Boolean = decoder.processFile()
+        Console.WriteLine()
+        Console.WriteLine("processFile: " & result)
+        Return If(result, 0, 1)
     End Function
 
     ''' <summary>

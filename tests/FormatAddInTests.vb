@@ -10,6 +10,9 @@ Public Class FormatAddInTests
     <InlineData("als", "CALRIRO GT MP4 Lossloss (ALS) Addin", "format", "MP4 Lossless Codec (ALS)")>
     <InlineData("tta", "GermaniX Transcoder TTA AddIn", "format", "True Lossless Audio (TTA)")>
     <InlineData("pac", "PelraVex Transcoder LPAC AddIn", "format", "LPAC Lossless Audio Codec (PAC)")>
+    <InlineData("mp3", "PelraVex Transcoder MP3 AddIn", "format", "MPEG-1 Audio Layer 3 (MP3)")>
+    <InlineData("wma", "PelraVex Transcoder WMA AddIn", "format", "Windows Media Audio (WMA)")>
+    <InlineData("Mini Player Plugin", "Mini Player Plugin", "process", "Mini Player Plugin")>
     <InlineData("mpc", "GermaniX Transcoder MusePack AddIn", "format", "MusePack Audio (MPC)")>
     <InlineData("ape", "PelraVex Transcoder Monkeys Audio AddIn", "format", "Monkeys Lossless Audio (APE)")>
     <InlineData("tak", "PelraVex Transcoder TAK AddIn", "format", "Tom's Lossless Audio (TAK)")>
@@ -23,6 +26,9 @@ Public Class FormatAddInTests
     <InlineData("als", "GermaniX Transcoder MP4 Lossless Addin")>
     <InlineData("tta", "GermaniX Transcoder TTA Addin")>
     <InlineData("pac", "PelraVex Transcoder LPAC Addin")>
+    <InlineData("mp3", "PelraVex Transcoder MP3 Addin")>
+    <InlineData("wma", "PelraVex Transcoder WMA Addin")>
+    <InlineData("Mini Player Plugin", "PelraVex Transcoder Mini Player Plugin")>
     <InlineData("mpc", "GermaniX Transcoder MusePack Addin")>
     <InlineData("ape", "PelraVex Transcoder Monekys Audio Addin")>
     <InlineData("tak", "PelraVex Transcoder TAK Addin")>

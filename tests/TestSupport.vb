@@ -63,6 +63,29 @@ Public Module TestSupport
         Return IO.File.ReadAllLines(log)
     End Function
 
+    ''' <summary>
+    ''' What ffprobe reports of a file's first audio stream: the entries asked for, comma-separated.
+    ''' </summary>
+    Public Function Probe(ByVal file As String, ByVal entries As String) As String
+        Dim start As New ProcessStartInfo("ffprobe", "-v error -select_streams a:0 -show_entries stream=" & entries & " -of csv=p=0 """ & file & """")
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        Using ffprobe As Process = Process.Start(start)
+            Return ffprobe.StandardOutput.ReadToEnd().Trim().TrimEnd(","c)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Lets the windows' timers run for the given time.
+    ''' </summary>
+    Public Sub Pump(ByVal milliseconds As Integer)
+        Dim clock As Stopwatch = Stopwatch.StartNew()
+        Do While clock.ElapsedMilliseconds < milliseconds
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
     Public Function OpenForm(ByVal name As String) As Form
         Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Name = name)
     End Function

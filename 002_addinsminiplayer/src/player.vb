@@ -153,7 +153,7 @@ Public Class player
     Private Sub ToolStripButton5_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton5.Click
         ' Toggles between pause and resume. isPaused is reset by every StartPlay.
         If isPaused Then
-            Bass.BASS_ChannelPlay(strm, True)
+            Bass.BASS_ChannelPlay(strm, False)
             isPaused = False
         Else
             Bass.BASS_ChannelPause(strm)

@@ -24,7 +24,7 @@ Public Class Mp3TranscoderAddIn
         End Get
     End Property
 
-    Public Property strSourceFile() As String
+    Public Property strSourceFile() As String Implements IPlugin.strSourceFile
         Get
             Return sFile
         End Get
@@ -33,7 +33,7 @@ Public Class Mp3TranscoderAddIn
         End Set
     End Property
 
-    Public Property strDestinationFile() As String
+    Public Property strDestinationFile() As String Implements IPlugin.strDestinationFile
         Get
             Return dFile
         End Get
@@ -115,7 +115,7 @@ Public Class Mp3TranscoderAddIn
 
         ' average Bitrate Encoding
         If My.Settings.MP3_ABR = True Then
-            sResult = sResult & " --abr " & My.Settings.MP3_CBRBitrate & " "
+            sResult = sResult & " --abr " & My.Settings.MP3_ABRBitrate & " "
         End If
 
         Return (sResult)

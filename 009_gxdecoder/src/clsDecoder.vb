@@ -168,7 +168,7 @@ Public Class clsDecoder
 			Case ".wma", ".wmv"
 				strm = BassWma.BASS_WMA_StreamCreateFile(InputFileName, 0, 0, BASSFlag.BASS_STREAM_DECODE)
 			Case ".spx"
-				strm = BassSpx.BASS_SPX_StreamCreateFile(InputFileName, 0, 0, BASSFlag.BASS_DEFAULT)
+				strm = BassSpx.BASS_SPX_StreamCreateFile(InputFileName, 0, 0, BASSFlag.BASS_STREAM_DECODE)
 			Case ".cda"
 				strm = BassCd.BASS_CD_StreamCreateFile(InputFileName, BASSFlag.BASS_STREAM_DECODE)
 			Case ".pac" ' LPAC Decoder
@@ -191,6 +191,7 @@ Public Class clsDecoder
 		End Select
 
 		If strm = 0 Then
+			Bass.BASS_Free()
 			Return False
 		End If
 
