@@ -13,6 +13,10 @@ Public Class FormatAddInTests
     <InlineData("mp3", "PelraVex Transcoder MP3 AddIn", "format", "MPEG-1 Audio Layer 3 (MP3)")>
     <InlineData("wma", "PelraVex Transcoder WMA AddIn", "format", "Windows Media Audio (WMA)")>
     <InlineData("Mini Player Plugin", "Mini Player Plugin", "process", "Mini Player Plugin")>
+    <InlineData("flac", "GermaniX Transcoder FLAC AddIn", "format", "Free Lossless Audio Codec (FLAC)")>
+    <InlineData("aac", "PelraVex Transcoder AAC/MP3 AddIn", "format", "Advanced Audio Coding (AAC)")>
+    <InlineData("ogg", "GermaniX Transcoder OGG Vorbis AddIn", "format", "Ogg Vorbis Audio (OGG)")>
+    <InlineData("mp2", "PelraVex Transcoder MP2 AddIn", "format", "MPEG-1 Audio Layer 2 (MP2)")>
     <InlineData("mpc", "GermaniX Transcoder MusePack AddIn", "format", "MusePack Audio (MPC)")>
     <InlineData("ape", "PelraVex Transcoder Monkeys Audio AddIn", "format", "Monkeys Lossless Audio (APE)")>
     <InlineData("tak", "PelraVex Transcoder TAK AddIn", "format", "Tom's Lossless Audio (TAK)")>
@@ -29,6 +33,10 @@ Public Class FormatAddInTests
     <InlineData("mp3", "PelraVex Transcoder MP3 Addin")>
     <InlineData("wma", "PelraVex Transcoder WMA Addin")>
     <InlineData("Mini Player Plugin", "PelraVex Transcoder Mini Player Plugin")>
+    <InlineData("flac", "GermaniX Transcoder FLAC Addin")>
+    <InlineData("aac", "PelraVex Transcoder AAC/MP4 Addin")>
+    <InlineData("ogg", "GermaniX Transcoder OGG Vorbis Addin")>
+    <InlineData("mp2", "PelraVex Transcoder MP2 Addin")>
     <InlineData("mpc", "GermaniX Transcoder MusePack Addin")>
     <InlineData("ape", "PelraVex Transcoder Monekys Audio Addin")>
     <InlineData("tak", "PelraVex Transcoder TAK Addin")>

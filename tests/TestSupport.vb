@@ -12,12 +12,24 @@ Public Module TestSupport
 
     Public Function LoadAddIn(ByVal key As String) As IPlugin
         Dim addIn As IPlugin = New AddInHost.Host().Find(key)
-        Dim settings As Type = addIn.GetType().Assembly.GetTypes().FirstOrDefault(Function(t) t.FullName.EndsWith(".My.MySettings"))
-        If settings IsNot Nothing Then
-            CType(settings.GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase).Reset()
-        End If
+        If Settings(addIn) IsNot Nothing Then Settings(addIn).Reset()
         Return addIn
     End Function
+
+    ''' <summary>
+    ''' The add-in's My.Settings, or Nothing when it has none.
+    ''' </summary>
+    Private Function Settings(ByVal addIn As IPlugin) As Configuration.ApplicationSettingsBase
+        Dim type As Type = addIn.GetType().Assembly.GetTypes().FirstOrDefault(Function(t) t.FullName.EndsWith(".My.MySettings"))
+        Return If(type Is Nothing, Nothing, CType(type.GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase))
+    End Function
+
+    ''' <summary>
+    ''' Stores one of the add-in's settings, as a saved value the dialog cannot give.
+    ''' </summary>
+    Public Sub SetSetting(ByVal addIn As IPlugin, ByVal name As String, ByVal value As Object)
+        Settings(addIn)(name) = value
+    End Sub
 
     ''' <summary>
     ''' A new folder whose name holds a space, so every path in it tests the quoting.

@@ -1,0 +1,67 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports AddIns.Interfaces
+Imports Xunit
+
+Public Class AacTests
+
+    ''' <summary>
+    ''' Converts song.aac; the add-in may change the destination's extension.
+    ''' </summary>
+    Private Function Process(ByVal addIn As IPlugin) As String()
+        Dim folder As String = NewFolder()
+        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
+        addIn.strDestinationFile = Path.Combine(folder, "song.aac")
+        Dim args() As String = EncoderCalls(Sub() Assert.True(addIn.processFile()))
+        Assert.Equal("aac", Probe(addIn.strDestinationFile, "codec_name"))
+        Assert.Equal({"faac.exe", addIn.strSourceFile, "-o", addIn.strDestinationFile}, {args(0), args(args.Length - 3), args(args.Length - 2), args(args.Length - 1)})
+        Return args.Skip(1).Take(args.Length - 4).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub ProcessRunsFaacWithTheSettingsOptions()
+        Dim addIn As IPlugin = LoadAddIn("aac")
+        Assert.Equal({"-P", "-X", "--tns", "-w", "-q", "100", "--mpeg-vers", "2", "--obj-type", "LC"}, Process(addIn))
+        Assert.EndsWith("song.aac", addIn.strDestinationFile)
+    End Sub
+
+    <Theory>
+    <InlineData(0, "4", ".mp4")>
+    <InlineData(1, "2", ".aac")>
+    <InlineData(2, "4", ".m4a")>
+    <InlineData(3, "4", ".m4b")>
+    Public Sub ConfigSavedContainerAndBitrateChangeTheOptionsAndExtension(ByVal header As Integer, ByVal version As String, ByVal extension As String)
+        Dim addIn As IPlugin = LoadAddIn("aac")
+        addIn.ShowConfig()
+        Dim config As Form = OpenForm("config")
+        CType(Child(config, "optABR"), RadioButton).Checked = True
+        Child(config, "cmbABRBitrate").Text = "128"
+        CType(Child(config, "cmbHeader"), ComboBox).SelectedIndex = header
+        Click(config, "btnOK")
+        Assert.False(config.Visible)
+        Assert.Equal({"-P", "-X", "--tns", "-w", "-b", "128", "--mpeg-vers", version, "--obj-type", "LC"}, Process(addIn))
+        Assert.EndsWith("song" & extension, addIn.strDestinationFile)
+    End Sub
+
+    <Fact>
+    Public Sub AHeaderOutsideTheListLeavesTheDestinationAlone()
+        Dim addIn As IPlugin = LoadAddIn("aac")
+        SetSetting(addIn, "FAAC_Header", 7)
+        Assert.Equal({"-P", "-X", "--tns", "-w", "-q", "100"}, Process(addIn))
+        Assert.EndsWith("song.aac", addIn.strDestinationFile)
+    End Sub
+
+    <Fact>
+    Public Sub ConfigLoadsTheSavedValuesAndCancelKeepsThem()
+        Dim addIn As IPlugin = LoadAddIn("aac")
+        addIn.ShowConfig()
+        Dim config As Form = OpenForm("config")
+        Assert.Equal({"True", "100", "192", "Raw AAC"},
+                     {CType(Child(config, "optVBR"), RadioButton).Checked.ToString(), Child(config, "lblVBRQuality").Text, Child(config, "cmbABRBitrate").Text, Child(config, "cmbHeader").Text})
+        CType(Child(config, "sldrVBRQuality"), TrackBar).Value = 200
+        Click(config, "btnCancel")
+        Assert.False(config.Visible)
+        Assert.Equal("100", Process(addIn)(5))
+    End Sub
+
+End Class
