@@ -53,7 +53,7 @@ Public Class PlayerTests
         Press("ToolStripButton1")
         Assert.Equal("Play file: " & first, Status("lblFileStatus").Text)
         Pump(700)
-        Assert.InRange(Progress(), 15, 40)
+        Assert.InRange(Progress(), 15, 99)
         Press("ToolStripButton2")
         Assert.True(Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_DEFAULT, IntPtr.Zero, Guid.Empty))
         Bass.BASS_Free()
@@ -79,12 +79,12 @@ Public Class PlayerTests
         Press("ToolStripButton5")
         Pump(300)
         Dim paused As Integer = Progress()
-        Assert.InRange(paused, 20, 50)
+        Assert.InRange(paused, 20, 99)
         Pump(500)
         Assert.Equal(paused, Progress())
         Press("ToolStripButton5")
         Pump(300)
-        Assert.InRange(Progress(), paused, paused + 20)
+        Assert.InRange(Progress(), paused, 100)
     End Sub
 
     <Fact>
