@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Windows.Forms
 Imports AddIns.Interfaces
 Imports Xunit
@@ -9,10 +8,7 @@ Public Class AacTests
     ''' Converts song.aac; the add-in may change the destination's extension.
     ''' </summary>
     Private Function Process(ByVal addIn As IPlugin) As String()
-        Dim folder As String = NewFolder()
-        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
-        addIn.strDestinationFile = Path.Combine(folder, "song.aac")
-        Dim args() As String = EncoderCalls(Sub() Assert.True(addIn.processFile()))
+        Dim args() As String = Encode(addIn, "song.aac")
         Assert.Equal("aac", Probe(addIn.strDestinationFile, "codec_name"))
         Assert.Equal({"faac.exe", addIn.strSourceFile, "-o", addIn.strDestinationFile}, {args(0), args(args.Length - 3), args(args.Length - 2), args(args.Length - 1)})
         Return args.Skip(1).Take(args.Length - 4).ToArray()

@@ -6,10 +6,7 @@ Imports Xunit
 Public Class AlsTests
 
     Private Function Process(ByVal addIn As IPlugin) As String()
-        Dim folder As String = NewFolder()
-        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
-        addIn.strDestinationFile = Path.Combine(folder, "a song.als")
-        Dim args() As String = EncoderCalls(Sub() Assert.True(addIn.processFile()))
+        Dim args() As String = Encode(addIn, "a song.als")
         Assert.True(IO.File.Exists(addIn.strDestinationFile))
         Assert.Equal(New String() {"mp4als.exe", addIn.strSourceFile, addIn.strDestinationFile}, {args(0), args(args.Length - 2), args(args.Length - 1)})
         Return args.Skip(1).Take(args.Length - 3).ToArray()

@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Windows.Forms
 Imports AddIns.Interfaces
 Imports Xunit
@@ -6,10 +5,7 @@ Imports Xunit
 Public Class FlacTests
 
     Private Function Process(ByVal addIn As IPlugin) As String()
-        Dim folder As String = NewFolder()
-        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
-        addIn.strDestinationFile = Path.Combine(folder, "a song.flac")
-        Dim args() As String = EncoderCalls(Sub() Assert.True(addIn.processFile()))
+        Dim args() As String = Encode(addIn, "a song.flac")
         Assert.Equal("flac", Probe(addIn.strDestinationFile, "codec_name"))
         Assert.Equal({"flac.exe", addIn.strSourceFile, "-o", addIn.strDestinationFile}, {args(0), args(args.Length - 3), args(args.Length - 2), args(args.Length - 1)})
         Return args.Skip(1).Take(args.Length - 4).ToArray()

@@ -7,10 +7,7 @@ Public Class LpacTests
     <Fact>
     Public Sub ProcessWritesThePacFileThroughFlac()
         Dim addIn As IPlugin = LoadAddIn("pac")
-        Dim folder As String = NewFolder()
-        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
-        addIn.strDestinationFile = Path.Combine(folder, "a song.pac")
-        Dim args() As String = EncoderCalls(Sub() Assert.True(addIn.processFile()))
+        Dim args() As String = Encode(addIn, "a song.pac")
         Assert.Equal({"flac.exe", "-s", "-f", addIn.strSourceFile, "-o", addIn.strDestinationFile}, args)
         Assert.Equal("fLaC", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(addIn.strDestinationFile), 0, 4))
     End Sub

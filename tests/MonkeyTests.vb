@@ -5,14 +5,12 @@ Imports Xunit
 Public Class MonkeyTests
 
     ''' <summary>
-    ''' processFile first shows its command line in a message box; this returns that line.
+    ''' processFile first shows its command line in a message box, and then runs that line. This
+    ''' returns the compression option that ends it.
     ''' </summary>
     Private Function Process(ByVal addIn As IPlugin) As String
-        Dim folder As String = NewFolder()
-        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
-        addIn.strDestinationFile = Path.Combine(folder, "a song.ape")
         Dim args() As String = Nothing
-        Dim shown As List(Of String) = MessageBoxes(Sub() args = EncoderCalls(Sub() Assert.True(addIn.processFile())))
+        Dim shown As List(Of String) = MessageBoxes(Sub() args = Encode(addIn, "a song.ape"))
         Assert.Equal({"mac.exe", addIn.strSourceFile, addIn.strDestinationFile}, args.Take(3))
         Assert.True(IO.File.Exists(addIn.strDestinationFile))
         Dim line As String = shown.Single()

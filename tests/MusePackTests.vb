@@ -5,10 +5,7 @@ Imports Xunit
 Public Class MusePackTests
 
     Private Function Process(ByVal addIn As IPlugin) As String()
-        Dim folder As String = NewFolder()
-        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
-        addIn.strDestinationFile = Path.Combine(folder, "a song.mpc")
-        Dim args() As String = EncoderCalls(Sub() Assert.True(addIn.processFile()))
+        Dim args() As String = Encode(addIn, "a song.mpc")
         Assert.Equal("MPCK", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(addIn.strDestinationFile), 0, 4))
         Return args
     End Function

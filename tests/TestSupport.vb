@@ -2,6 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports AddIns.Interfaces
+Imports Xunit
 
 ''' <summary>
 ''' What the tests share: add-ins loaded through the example host, with their settings back at
@@ -97,6 +98,17 @@ Public Module TestSupport
             Threading.Thread.Sleep(10)
         Loop
     End Sub
+
+    ''' <summary>
+    ''' Has the add-in convert a WAV made here to the named destination, in a new folder, and
+    ''' returns the encoder stand-in calls that processFile made.
+    ''' </summary>
+    Public Function Encode(ByVal addIn As IPlugin, ByVal destination As String) As String()
+        Dim folder As String = NewFolder()
+        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
+        addIn.strDestinationFile = Path.Combine(folder, destination)
+        Return EncoderCalls(Sub() Assert.True(addIn.processFile()))
+    End Function
 
     Public Function OpenForm(ByVal name As String) As Form
         Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Name = name)

@@ -7,10 +7,7 @@ Public Class TtaTests
     <Fact>
     Public Sub ProcessRunsTheEncoderWithEachPathAsOneArgument()
         Dim addIn As IPlugin = LoadAddIn("tta")
-        Dim folder As String = NewFolder()
-        addIn.strSourceFile = MakeWav(Path.Combine(folder, "a song.wav"))
-        addIn.strDestinationFile = Path.Combine(folder, "a song.tta")
-        Dim args() As String = EncoderCalls(Sub() Assert.True(addIn.processFile()))
+        Dim args() As String = Encode(addIn, "a song.tta")
         Assert.Equal({"ttaenc.exe", "-e", addIn.strSourceFile, "-o", addIn.strDestinationFile}, args)
         Assert.Equal("TTA1", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(addIn.strDestinationFile), 0, 4))
     End Sub
