@@ -26,7 +26,7 @@ Module Program
             Return Decode(args(1), args(2))
         End If
         Dim plugin As IPlugin = If(args.Length > 1, host.Find(args(1)), Nothing)
-        If plugin Is Nothing Then
+        If plugin Is Nothing OrElse (args(0) = "process" AndAlso args.Length < 3) Then
             Console.Error.WriteLine("usage: AddInHost [list | process addin source [destination] | config addin | about addin | decode source destination]")
             Return 2
         End If
