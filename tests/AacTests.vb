@@ -16,7 +16,7 @@ Public Class AacTests
 
     <Fact>
     Public Sub ProcessRunsFaacWithTheSettingsOptions()
-        Dim addIn As IPlugin = LoadAddIn("aac")
+        Dim addIn As IPlugin = LoadAddIn("addinsAac.dll")
         Assert.Equal({"-P", "-X", "--tns", "-w", "-q", "100", "--mpeg-vers", "2", "--obj-type", "LC"}, Process(addIn))
         Assert.EndsWith("song.aac", addIn.strDestinationFile)
     End Sub
@@ -27,7 +27,7 @@ Public Class AacTests
     <InlineData(2, "4", ".m4a")>
     <InlineData(3, "4", ".m4b")>
     Public Sub ConfigSavedContainerAndBitrateChangeTheOptionsAndExtension(ByVal header As Integer, ByVal version As String, ByVal extension As String)
-        Dim addIn As IPlugin = LoadAddIn("aac")
+        Dim addIn As IPlugin = LoadAddIn("addinsAac.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         CType(Child(config, "optABR"), RadioButton).Checked = True
@@ -41,7 +41,7 @@ Public Class AacTests
 
     <Fact>
     Public Sub AHeaderOutsideTheListLeavesTheDestinationAlone()
-        Dim addIn As IPlugin = LoadAddIn("aac")
+        Dim addIn As IPlugin = LoadAddIn("addinsAac.dll")
         SetSetting(addIn, "FAAC_Header", 7)
         Assert.Equal({"-P", "-X", "--tns", "-w", "-q", "100"}, Process(addIn))
         Assert.EndsWith("song.aac", addIn.strDestinationFile)
@@ -49,7 +49,7 @@ Public Class AacTests
 
     <Fact>
     Public Sub ConfigLoadsTheSavedValuesAndCancelKeepsThem()
-        Dim addIn As IPlugin = LoadAddIn("aac")
+        Dim addIn As IPlugin = LoadAddIn("addinsAac.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         Assert.Equal({"True", "100", "192", "Raw AAC"},

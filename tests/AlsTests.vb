@@ -14,7 +14,7 @@ Public Class AlsTests
 
     <Fact>
     Public Sub ProcessRunsTheEncoderWithTheSettingsOptions()
-        Assert.Equal({"-v", "-a", "-i", "-p", "-o10"}, Process(LoadAddIn("als")))
+        Assert.Equal({"-v", "-a", "-i", "-p", "-o10"}, Process(LoadAddIn("addinsmfals.dll")))
     End Sub
 
     <Theory>
@@ -23,7 +23,7 @@ Public Class AlsTests
     <InlineData("Best", "-z3")>
     <InlineData("No RLSMLS", Nothing)>
     Public Sub ConfigSavedChangesTheOptions(ByVal mode As String, ByVal flag As String)
-        Dim addIn As IPlugin = LoadAddIn("als")
+        Dim addIn As IPlugin = LoadAddIn("addinsmfals.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         CType(Child(config, "chkALS_ISC"), CheckBox).Checked = False
@@ -38,7 +38,7 @@ Public Class AlsTests
 
     <Fact>
     Public Sub ConfigLoadsTheSavedValuesAndCancelKeepsThem()
-        Dim addIn As IPlugin = LoadAddIn("als")
+        Dim addIn As IPlugin = LoadAddIn("addinsmfals.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         Assert.Equal(10, CType(Child(config, "sldrPrediction"), TrackBar).Value)

@@ -13,12 +13,12 @@ Public Class FlacTests
 
     <Fact>
     Public Sub ProcessRunsFlacWithTheSettingsOptions()
-        Assert.Equal({"-f", "-5"}, Process(LoadAddIn("flac")))
+        Assert.Equal({"-f", "-5"}, Process(LoadAddIn("Addnsgxflac.dll")))
     End Sub
 
     <Fact>
     Public Sub ConfigSavedGivesEachCheckedOptionItsFlag()
-        Dim addIn As IPlugin = LoadAddIn("flac")
+        Dim addIn As IPlugin = LoadAddIn("Addnsgxflac.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         Child(config, "cmbFlacCompression").Text = "8"
@@ -32,7 +32,7 @@ Public Class FlacTests
 
     <Fact>
     Public Sub ConfigLoadsTheSavedValuesAndCancelKeepsThem()
-        Dim addIn As IPlugin = LoadAddIn("flac")
+        Dim addIn As IPlugin = LoadAddIn("Addnsgxflac.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         Assert.Equal("5", Child(config, "cmbFlacCompression").Text)

@@ -21,7 +21,7 @@ Public Class MonkeyTests
 
     <Fact>
     Public Sub ProcessShowsAndRunsTheCommandLine()
-        Assert.Equal("-c2000", Process(LoadAddIn("ape")))
+        Assert.Equal("-c2000", Process(LoadAddIn("Addinsgxmonkey.dll")))
     End Sub
 
     <Theory>
@@ -31,7 +31,7 @@ Public Class MonkeyTests
     <InlineData("Insane", "-c5000")>
     <InlineData("typed text", "-c2000")>
     Public Sub ConfigSavedChangesTheLevel(ByVal level As String, ByVal flag As String)
-        Dim addIn As IPlugin = LoadAddIn("ape")
+        Dim addIn As IPlugin = LoadAddIn("Addinsgxmonkey.dll")
         addIn.ShowConfig()
         Dim config As Windows.Forms.Form = OpenForm("config")
         Assert.Equal("Normal", Child(config, "cmbMonkeyCompression").Text)
@@ -43,7 +43,7 @@ Public Class MonkeyTests
 
     <Fact>
     Public Sub ConfigCancelKeepsTheLevel()
-        Dim addIn As IPlugin = LoadAddIn("ape")
+        Dim addIn As IPlugin = LoadAddIn("Addinsgxmonkey.dll")
         addIn.ShowConfig()
         Dim config As Windows.Forms.Form = OpenForm("config")
         Child(config, "cmbMonkeyCompression").Text = "Insane"

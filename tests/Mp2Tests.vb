@@ -13,14 +13,14 @@ Public Class Mp2Tests
 
     <Fact>
     Public Sub ProcessRunsTooLameWithTheSettingsOptions()
-        Assert.Equal({"-m", "s"}, Process(LoadAddIn("mp2")))
+        Assert.Equal({"-m", "s"}, Process(LoadAddIn("appMp2Transcoder.dll")))
     End Sub
 
     <Theory>
     <InlineData("optVBR", "-m m -v 10")>
     <InlineData("optCBR", "-m m -b 128")>
     Public Sub ConfigSavedChoosesTheMode(ByVal mode As String, ByVal options As String)
-        Dim addIn As IPlugin = LoadAddIn("mp2")
+        Dim addIn As IPlugin = LoadAddIn("appMp2Transcoder.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         CType(Child(config, mode), RadioButton).Checked = True
@@ -34,7 +34,7 @@ Public Class Mp2Tests
 
     <Fact>
     Public Sub ConfigLoadsTheSavedValuesAndCancelKeepsThem()
-        Dim addIn As IPlugin = LoadAddIn("mp2")
+        Dim addIn As IPlugin = LoadAddIn("appMp2Transcoder.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         Assert.Equal({"Stereo", "40", "192"}, {Child(config, "cmbChannels").Text, Child(config, "lblQuality").Text, Child(config, "cmbCBRBitrate").Text})

@@ -13,7 +13,7 @@ Public Class Mp3Tests
 
     <Fact>
     Public Sub ProcessRunsLameWithTheSettingsOptions()
-        Assert.Equal({"-m", "j", "-v", "-b", "192", "-V", "4"}, Process(LoadAddIn("mp3")))
+        Assert.Equal({"-m", "j", "-v", "-b", "192", "-V", "4"}, Process(LoadAddIn("AddInsgxmp3.dll")))
     End Sub
 
     <Theory>
@@ -21,7 +21,7 @@ Public Class Mp3Tests
     <InlineData("optCBR", "-m s -b 128 -q 0 --cbr")>
     <InlineData("optABR", "-m s --abr 96")>
     Public Sub ConfigSavedChoosesTheMode(ByVal mode As String, ByVal options As String)
-        Dim addIn As IPlugin = LoadAddIn("mp3")
+        Dim addIn As IPlugin = LoadAddIn("AddInsgxmp3.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         CType(Child(config, mode), RadioButton).Checked = True
@@ -38,7 +38,7 @@ Public Class Mp3Tests
 
     <Fact>
     Public Sub ConfigLoadsTheSavedValuesAndCancelKeepsThem()
-        Dim addIn As IPlugin = LoadAddIn("mp3")
+        Dim addIn As IPlugin = LoadAddIn("AddInsgxmp3.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         Assert.True(Child(config, "groupVBR").Enabled)

@@ -12,7 +12,7 @@ Public Class MusePackTests
 
     <Fact>
     Public Sub ProcessRunsTheEncoderWithTheSavedPreset()
-        Dim addIn As IPlugin = LoadAddIn("mpc")
+        Dim addIn As IPlugin = LoadAddIn("addinMusePack.dll")
         Dim args() As String = Process(addIn)
         Assert.Equal({"mppenc.exe", "--xlevel", "--standard", addIn.strSourceFile, addIn.strDestinationFile}, args)
     End Sub
@@ -23,7 +23,7 @@ Public Class MusePackTests
     <InlineData("xtreme / extreme high quality (168... 212 kbps)", "--extreme")>
     <InlineData("typed text", Nothing)>
     Public Sub ConfigSavedChangesThePreset(ByVal preset As String, ByVal flag As String)
-        Dim addIn As IPlugin = LoadAddIn("mpc")
+        Dim addIn As IPlugin = LoadAddIn("addinMusePack.dll")
         addIn.ShowConfig()
         Dim config As Windows.Forms.Form = OpenForm("config")
         Assert.Equal("standard / high quality (142... 184 kbps)", Child(config, "cmbMPCCompression").Text)
@@ -36,7 +36,7 @@ Public Class MusePackTests
 
     <Fact>
     Public Sub ConfigCancelKeepsThePreset()
-        Dim addIn As IPlugin = LoadAddIn("mpc")
+        Dim addIn As IPlugin = LoadAddIn("addinMusePack.dll")
         addIn.ShowConfig()
         Dim config As Windows.Forms.Form = OpenForm("config")
         Child(config, "cmbMPCCompression").Text = "thumb / low quality (58... 86 kbps)"

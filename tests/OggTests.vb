@@ -13,7 +13,7 @@ Public Class OggTests
 
     <Fact>
     Public Sub ProcessRunsOggencByQuality()
-        Assert.Equal({"-q", "3"}, Process(LoadAddIn("ogg")))
+        Assert.Equal({"-q", "3"}, Process(LoadAddIn("addingxogg.dll")))
     End Sub
 
     <Theory>
@@ -21,7 +21,7 @@ Public Class OggTests
     <InlineData("optCBR", "-b 96")>
     <InlineData("optQuality", "-q 6")>
     Public Sub ConfigSavedChoosesTheMode(ByVal mode As String, ByVal options As String)
-        Dim addIn As IPlugin = LoadAddIn("ogg")
+        Dim addIn As IPlugin = LoadAddIn("addingxogg.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         CType(Child(config, mode), RadioButton).Checked = True
@@ -36,7 +36,7 @@ Public Class OggTests
 
     <Fact>
     Public Sub ConfigLoadsTheSavedValuesAndCancelKeepsThem()
-        Dim addIn As IPlugin = LoadAddIn("ogg")
+        Dim addIn As IPlugin = LoadAddIn("addingxogg.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         Assert.Equal({"True", "96", "192", "128", "3"},

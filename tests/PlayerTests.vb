@@ -16,7 +16,7 @@ Public Class PlayerTests
     ''' Opens the player as the host does, with the source list given.
     ''' </summary>
     Private Function Open(ByVal sources As String) As ListView
-        Dim addIn As IPlugin = LoadAddIn("Mini Player Plugin")
+        Dim addIn As IPlugin = LoadAddIn("addinsminiplayer.dll")
         addIn.strSourceFile = sources
         addIn.processFile()
         player = OpenForm("player")
@@ -99,7 +99,7 @@ Public Class PlayerTests
         Open(first)
         Assert.Equal({"PelraVex Transcoder Mini Player Plugin" & vbLf & "(C) 2007 by Max Mustermann" & vbLf & "All rights reserved" & vbLf},
                      MessageBoxes(Sub() Press("ToolStripButton6")))
-        Assert.Equal({"No function."}, MessageBoxes(AddressOf LoadAddIn("Mini Player Plugin").ShowConfig))
+        Assert.Equal({"No function."}, MessageBoxes(AddressOf LoadAddIn("addinsminiplayer.dll").ShowConfig))
     End Sub
 
 End Class

@@ -14,12 +14,12 @@ Public Class TakTests
 
     <Fact>
     Public Sub ProcessRunsTheEncoderWithTheSettingsOptions()
-        Assert.Equal({"-e", "-p2", "-overwrite", "-wm0"}, Process(LoadAddIn("tak")))
+        Assert.Equal({"-e", "-p2", "-overwrite", "-wm0"}, Process(LoadAddIn("Addinsgxtak.dll")))
     End Sub
 
     <Fact>
     Public Sub ConfigSavedChangesTheOptions()
-        Dim addIn As IPlugin = LoadAddIn("tak")
+        Dim addIn As IPlugin = LoadAddIn("Addinsgxtak.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         Assert.Equal("Normal", Child(config, "cmbTAK_Preset").Text)
@@ -33,7 +33,7 @@ Public Class TakTests
 
     <Fact>
     Public Sub ConfigCancelKeepsTheOptions()
-        Dim addIn As IPlugin = LoadAddIn("tak")
+        Dim addIn As IPlugin = LoadAddIn("Addinsgxtak.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         CType(Child(config, "chkTAK_Verify"), CheckBox).Checked = True

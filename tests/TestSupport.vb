@@ -11,10 +11,25 @@ Imports Xunit
 ''' </summary>
 Public Module TestSupport
 
-    Public Function LoadAddIn(ByVal key As String) As IPlugin
-        Dim addIn As IPlugin = New AddInHost.Host().Find(key)
+    Public Function LoadAddIn(ByVal dll As String) As IPlugin
+        Dim addIn As IPlugin = New AddInHost.Host().Load(dll)
         If Settings(addIn) IsNot Nothing Then Settings(addIn).Reset()
         Return addIn
+    End Function
+
+    ''' <summary>
+    ''' Runs the example host's command line and returns the lines it printed.
+    ''' </summary>
+    Public Function HostOutput(ByVal ParamArray args() As String) As String()
+        Dim output As New StringWriter()
+        Dim console As TextWriter = System.Console.Out
+        System.Console.SetOut(output)
+        Try
+            AddInHost.Program.Main(args)
+        Finally
+            System.Console.SetOut(console)
+        End Try
+        Return output.ToString().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
     End Function
 
     ''' <summary>

@@ -6,7 +6,7 @@ Public Class TtaTests
 
     <Fact>
     Public Sub ProcessRunsTheEncoderWithEachPathAsOneArgument()
-        Dim addIn As IPlugin = LoadAddIn("tta")
+        Dim addIn As IPlugin = LoadAddIn("addingxtta.dll")
         Dim args() As String = Encode(addIn, "a song.tta")
         Assert.Equal({"ttaenc.exe", "-e", addIn.strSourceFile, "-o", addIn.strDestinationFile}, args)
         Assert.Equal("TTA1", Text.Encoding.ASCII.GetString(IO.File.ReadAllBytes(addIn.strDestinationFile), 0, 4))
@@ -14,7 +14,7 @@ Public Class TtaTests
 
     <Fact>
     Public Sub ConfigSaysThereIsNone()
-        Dim addIn As IPlugin = LoadAddIn("tta")
+        Dim addIn As IPlugin = LoadAddIn("addingxtta.dll")
         Assert.Equal({"No config possible."}, MessageBoxes(AddressOf addIn.ShowConfig))
     End Sub
 

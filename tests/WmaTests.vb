@@ -19,7 +19,7 @@ Public Class WmaTests
 
     <Fact>
     Public Sub ProcessWritesACbrWma()
-        Dim wma() As String = Process(LoadAddIn("wma"))
+        Dim wma() As String = Process(LoadAddIn("addinsselriria.dll"))
         Assert.Equal("wmav2", wma(0))
         Assert.InRange(CDbl(wma(1)), 0.9, 1.2)
         Assert.Equal("128000", wma(2))
@@ -27,7 +27,7 @@ Public Class WmaTests
 
     <Fact>
     Public Sub ConfigSavedVbrQualityShapesTheEncode()
-        Dim addIn As IPlugin = LoadAddIn("wma")
+        Dim addIn As IPlugin = LoadAddIn("addinsselriria.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         CType(Child(config, "optWMAVBR"), RadioButton).Checked = True
@@ -40,7 +40,7 @@ Public Class WmaTests
 
     <Fact>
     Public Sub ConfigListsTheRatesForTheFormatAndSavesTheChoices()
-        Dim addIn As IPlugin = LoadAddIn("wma")
+        Dim addIn As IPlugin = LoadAddIn("addinsselriria.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
         Dim rates = Function() CType(Child(config, "cmbCBR_Bitrates"), ComboBox).Items.Cast(Of Integer)()
