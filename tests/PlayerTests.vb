@@ -48,13 +48,15 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
-    Public Sub PlayShowsTheFileAndItsProgressAndStopReleasesTheDevice()
+    Public Sub PlayShowsTheFileAndItsProgressAndStopClearsItAndReleasesTheDevice()
         Open(first & "," & second)
         Press("ToolStripButton1")
         Assert.Equal("Play file: " & first, Status("lblFileStatus").Text)
         Pump(700)
         Assert.InRange(Progress(), 15, 99)
         Press("ToolStripButton2")
+        Pump(300)
+        Assert.Equal(0, Progress())
         Assert.True(Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_DEFAULT, IntPtr.Zero, Guid.Empty))
         Bass.BASS_Free()
     End Sub

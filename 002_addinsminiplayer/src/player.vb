@@ -91,6 +91,7 @@ Public Class player
         Bass.BASS_StreamFree(strm)
         Bass.BASS_Stop()
         Bass.BASS_Free()
+        Timer1.Enabled = False
         prgFile.Value = 0
 
     End Sub
