@@ -17,16 +17,16 @@ Public Class AacTests
     <Fact>
     Public Sub ProcessRunsFaacWithTheSettingsOptions()
         Dim addIn As IPlugin = LoadAddIn("addinsAac.dll")
-        Assert.Equal({"-P", "-X", "--tns", "-w", "-q", "100", "--mpeg-vers", "2", "--obj-type", "LC"}, Process(addIn))
+        Assert.Equal({"-P", "-X", "--tns", "-q", "100", "--mpeg-vers", "2", "--obj-type", "LC"}, Process(addIn))
         Assert.EndsWith("song.aac", addIn.strDestinationFile)
     End Sub
 
     <Theory>
-    <InlineData(0, "4", ".mp4")>
-    <InlineData(1, "2", ".aac")>
-    <InlineData(2, "4", ".m4a")>
-    <InlineData(3, "4", ".m4b")>
-    Public Sub ConfigSavedContainerAndBitrateChangeTheOptionsAndExtension(ByVal header As Integer, ByVal version As String, ByVal extension As String)
+    <InlineData(0, "-w --mpeg-vers 4", ".mp4", "mov,mp4,m4a,3gp,3g2,mj2")>
+    <InlineData(1, "--mpeg-vers 2", ".aac", "aac")>
+    <InlineData(2, "-w --mpeg-vers 4", ".m4a", "mov,mp4,m4a,3gp,3g2,mj2")>
+    <InlineData(3, "-w --mpeg-vers 4", ".m4b", "mov,mp4,m4a,3gp,3g2,mj2")>
+    Public Sub ConfigSavedContainerAndBitrateChangeTheOptionsAndExtension(ByVal header As Integer, ByVal mpegOptions As String, ByVal extension As String, ByVal container As String)
         Dim addIn As IPlugin = LoadAddIn("addinsAac.dll")
         addIn.ShowConfig()
         Dim config As Form = OpenForm("config")
@@ -35,15 +35,16 @@ Public Class AacTests
         CType(Child(config, "cmbHeader"), ComboBox).SelectedIndex = header
         Click(config, "btnOK")
         Assert.False(config.Visible)
-        Assert.Equal({"-P", "-X", "--tns", "-w", "-b", "128", "--mpeg-vers", version, "--obj-type", "LC"}, Process(addIn))
+        Assert.Equal({"-P", "-X", "--tns", "-b", "128"}.Concat(mpegOptions.Split(" "c)).Concat({"--obj-type", "LC"}), Process(addIn))
         Assert.EndsWith("song" & extension, addIn.strDestinationFile)
+        Assert.Equal(container, Probe(addIn.strDestinationFile, "codec_name:format=format_name").Split(CChar(vbLf)).Last().Trim(""""c))
     End Sub
 
     <Fact>
     Public Sub AHeaderOutsideTheListLeavesTheDestinationAlone()
         Dim addIn As IPlugin = LoadAddIn("addinsAac.dll")
         SetSetting(addIn, "FAAC_Header", 7)
-        Assert.Equal({"-P", "-X", "--tns", "-w", "-q", "100"}, Process(addIn))
+        Assert.Equal({"-P", "-X", "--tns", "-q", "100"}, Process(addIn))
         Assert.EndsWith("song.aac", addIn.strDestinationFile)
     End Sub
 
@@ -57,7 +58,7 @@ Public Class AacTests
         CType(Child(config, "sldrVBRQuality"), TrackBar).Value = 200
         Click(config, "btnCancel")
         Assert.False(config.Visible)
-        Assert.Equal("100", Process(addIn)(5))
+        Assert.Equal("100", Process(addIn)(4))
     End Sub
 
 End Class

@@ -63,6 +63,19 @@ Public Class DecoderTests
         Assert.Equal(IO.File.ReadAllBytes(source), IO.File.ReadAllBytes(decoded))
     End Sub
 
+    <Theory>
+    <InlineData(".tak")>
+    <InlineData(".als")>
+    <InlineData(".shn")>
+    <InlineData(".rka")>
+    <InlineData(".pac")>
+    Public Sub ProcessFileReturnsFalseWhenTheExternalDecoderWritesNoFile(ByVal extension As String)
+        Dim decoder As New Decoder()
+        decoder.srcFile = MakeWav(Path.Combine(folder, "a song" & extension))
+        decoder.desFile = Path.Combine(folder, "missing folder", "out.wav")
+        Assert.False(decoder.processFile())
+    End Sub
+
     <Fact>
     Public Sub AnUnknownExtensionReturnsFalseAndLeavesTheDecoderUsable()
         Dim decoder As New Decoder()
@@ -81,14 +94,21 @@ Public Class DecoderTests
         Dim calls() As String = EncoderCalls(Sub() Assert.True(decoder.DecodeCLI("")))
         Assert.Equal({"gxSpeechEnc.exe", "D,PCM," & decoder.InputFileName & "," & decoder.OutputFileName & ",0,0,0,0,0)"}, calls)
         Assert.True(IO.File.Exists(decoder.OutputFileName))
+        decoder.OutputFileName = Path.Combine(folder, "missing folder", "out.wav")
+        Assert.False(decoder.DecodeCLI(""))
     End Sub
 
+    ''' <summary>
+    ''' Each supported format decodes; ffmpeg and the external decoders' stand-ins take a WAV by any name.
+    ''' </summary>
     <Fact>
     Public Sub VersionAndSupportedFormats()
         Assert.Equal(GetType(Decoder).Assembly.GetName().Version.ToString(), New Decoder().GetVersion())
         Dim formats() As String = New clsDecoder().GetDecoderSupportedFormats().Split(","c)
-        Assert.Equal(28, formats.Length)
         Assert.Superset(New HashSet(Of String) From {".mp3", ".wav", ".ogg", ".flac", ".pac", ".shn", ".als", ".rka", ".tak"}, New HashSet(Of String)(formats))
+        For Each extension As String In formats
+            Decode(MakeWav(Path.Combine(folder, "a song" & extension), 0.1), New List(Of Integer))
+        Next
     End Sub
 
 End Class

@@ -46,4 +46,27 @@ Public Class FormatAddInTests
         Assert.Contains("All rights reserved", text)
     End Sub
 
+    ''' <summary>
+    ''' The encoder writes nothing when the source cannot be read, and processFile says so.
+    ''' </summary>
+    <Theory>
+    <InlineData("addinsmfals.dll", "als")>
+    <InlineData("addinsAac.dll", "aac")>
+    <InlineData("Addnsgxflac.dll", "flac")>
+    <InlineData("addingxtta.dll", "tta")>
+    <InlineData("addinsgxlpac.dll", "pac")>
+    <InlineData("AddInsgxmp3.dll", "mp3")>
+    <InlineData("addingxogg.dll", "ogg")>
+    <InlineData("addinMusePack.dll", "mpc")>
+    <InlineData("Addinsgxmonkey.dll", "ape")>
+    <InlineData("appMp2Transcoder.dll", "mp2")>
+    Public Sub ProcessReturnsFalseWhenTheEncoderWritesNoFile(ByVal dll As String, ByVal suffix As String)
+        Dim folder As String = NewFolder()
+        Dim addIn As IPlugin = LoadAddIn(dll)
+        addIn.strSourceFile = IO.Path.Combine(folder, "missing.wav")
+        addIn.strDestinationFile = IO.Path.Combine(folder, "a song." & suffix)
+        Assert.False(addIn.processFile())
+        Assert.False(IO.File.Exists(addIn.strDestinationFile))
+    End Sub
+
 End Class

@@ -5,22 +5,20 @@ Imports Xunit
 Public Class MonkeyTests
 
     ''' <summary>
-    ''' processFile first shows its command line in a message box, and then runs that line. This
+    ''' processFile runs its command line with no message box, so a batch runs unattended. This
     ''' returns the compression option that ends it.
     ''' </summary>
     Private Function Process(ByVal addIn As IPlugin) As String
         Dim args() As String = Nothing
-        Dim shown As List(Of String) = MessageBoxes(Sub() args = Encode(addIn, "a song.ape"))
+        Assert.Empty(MessageBoxes(Sub() args = Encode(addIn, "a song.ape")))
         Assert.Equal({"mac.exe", addIn.strSourceFile, addIn.strDestinationFile}, args.Take(3))
         Assert.True(IO.File.Exists(addIn.strDestinationFile))
-        Dim line As String = shown.Single()
-        Assert.StartsWith(AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & "\Encoder\mac.exe """ & addIn.strSourceFile & """ """ & addIn.strDestinationFile & """ -c", line)
-        Assert.Equal(args(3), line.Substring(line.LastIndexOf(" "c) + 1))
+        Assert.Equal(4, args.Length)
         Return args(3)
     End Function
 
     <Fact>
-    Public Sub ProcessShowsAndRunsTheCommandLine()
+    Public Sub ProcessRunsTheCommandLineWithoutAMessageBox()
         Assert.Equal("-c2000", Process(LoadAddIn("Addinsgxmonkey.dll")))
     End Sub
 

@@ -74,6 +74,17 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
+    Public Sub PlayBackAndNextDoNothingWhileNoFileIsSelected()
+        Dim files As ListView = Open(first & "," & second)
+        files.SelectedItems.Clear()
+        For Each button As String In {"ToolStripButton1", "ToolStripButton3", "ToolStripButton4"}
+            Press(button)
+        Next
+        Assert.Empty(files.SelectedItems)
+        Assert.Equal("", Status("lblFileStatus").Text)
+    End Sub
+
+    <Fact>
     Public Sub PauseThenResumeKeepsThePosition()
         Open(first)
         Press("ToolStripButton1")

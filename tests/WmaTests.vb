@@ -60,4 +60,15 @@ Public Class WmaTests
         Click(config, "btnCancel")
     End Sub
 
+    <Fact>
+    Public Sub ASourceThatCannotBeReadReturnsFalseAndFreesBass()
+        Dim addIn As IPlugin = LoadAddIn("addinsselriria.dll")
+        Dim folder As String = NewFolder()
+        addIn.strSourceFile = Path.Combine(folder, "missing.wav")
+        addIn.strDestinationFile = Path.Combine(folder, "a song.wma")
+        Assert.False(addIn.processFile())
+        Assert.False(IO.File.Exists(addIn.strDestinationFile))
+        Assert.Equal("wmav2", Process(addIn)(0))
+    End Sub
+
 End Class

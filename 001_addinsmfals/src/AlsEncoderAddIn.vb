@@ -47,7 +47,7 @@ Public Class AlsEncoderAddIn
         cmd = cmd & CreateALSRules() & " """ & sFile & """ """ & dFile & """"
         ' Waits with a hidden window until the encoder process exits.
         Shell(cmd, AppWinStyle.Hide, True)
-        Return True
+        Return IO.File.Exists(dFile)
     End Function
 
     Public Function GetSuffix() As String Implements AddIns.Interfaces.IPlugin.GetSuffix

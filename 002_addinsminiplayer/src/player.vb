@@ -33,7 +33,8 @@ Public Class player
     End Sub
 
     Public Sub StartPlay(Optional ByVal myIndex As Integer = 0)
-        ' Needs at least one selected item in lvFiles; the first selected item is the one played.
+        ' Plays the first selected item in lvFiles, and does nothing while none is selected.
+        If lvFiles.SelectedItems.Count = 0 Then Return
         Dim myname As String = lvFiles.SelectedItems(0).Text
         mFile = My.Computer.FileSystem.GetFileInfo(myname)
         mExt = LCase(mFile.Extension)
@@ -118,7 +119,8 @@ Public Class player
     End Sub
 
     Private Sub ToolStripButton3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton3.Click
-        ' Needs a selected item. From the first item it wraps round to the last.
+        ' Does nothing while no item is selected. From the first item it wraps round to the last.
+        If lvFiles.SelectedItems.Count = 0 Then Return
         Dim myIndex As Integer = lvFiles.SelectedItems(0).Index
         If myIndex = 0 Then
             lvFiles.Items(lvFiles.Items.Count - 1).Selected = True
@@ -135,7 +137,8 @@ Public Class player
     End Sub
 
     Private Sub ToolStripButton4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton4.Click
-        ' Needs a selected item. From the last item it wraps round to the first.
+        ' Does nothing while no item is selected. From the last item it wraps round to the first.
+        If lvFiles.SelectedItems.Count = 0 Then Return
         Dim myIndex As Integer = lvFiles.SelectedItems(0).Index
         If myIndex = (lvFiles.Items.Count - 1) Then
             lvFiles.Items(myIndex).Selected = False

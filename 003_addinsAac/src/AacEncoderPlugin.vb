@@ -61,7 +61,7 @@ Public Class AacEncoderPlugin
         ' Wait is True, so this blocks until the encoder process exits.
         Shell(exec, vbHide, True)
 
-        Return True
+        Return IO.File.Exists(dFile)
 
     End Function
 
@@ -95,7 +95,7 @@ Public Class AacEncoderPlugin
 
         Dim strMP4Rules As String = ""
 
-        strMP4Rules = strMP4Rules & " -P -X --tns -w "
+        strMP4Rules = strMP4Rules & " -P -X --tns "
 
 
         'Bitrate settings
@@ -109,7 +109,7 @@ Public Class AacEncoderPlugin
         Select Case My.Settings.FAAC_Header
             Case 0  'Create MP4 File with AAC Container
 
-                strMP4Rules = strMP4Rules & " --mpeg-vers 4 --obj-type LC "
+                strMP4Rules = strMP4Rules & " -w --mpeg-vers 4 --obj-type LC "
                 ' Only paths containing ".aac" change, and every ".aac" in the path is replaced,
                 ' not just the extension.
                 dFile = dFile.Replace(".aac", ".mp4")
@@ -121,12 +121,12 @@ Public Class AacEncoderPlugin
 
             Case 2  'Create M4A Output Format
 
-                strMP4Rules = strMP4Rules & " --mpeg-vers 4 --obj-type LC "
+                strMP4Rules = strMP4Rules & " -w --mpeg-vers 4 --obj-type LC "
                 dFile = dFile.Replace(".aac", ".m4a")
 
             Case 3  'Create M4B File with full AAC Container
 
-                strMP4Rules = strMP4Rules & " --mpeg-vers 4 --obj-type LC "
+                strMP4Rules = strMP4Rules & " -w --mpeg-vers 4 --obj-type LC "
                 dFile = dFile.Replace(".aac", ".m4b")
 
 

@@ -51,7 +51,7 @@ Public Class FlacEncoderAddIn
               " """ & sFile & """ -o """ & dFile & """"
         ' Waits with a hidden window until the encoder process exits.
         Shell(cmd, AppWinStyle.Hide, True)
-        Return True
+        Return IO.File.Exists(dFile)
     End Function
 
     Public Function GetSuffix() As String Implements IPlugin.GetSuffix

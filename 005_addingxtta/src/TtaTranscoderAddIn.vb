@@ -52,7 +52,7 @@ Public Class TtaTranscoderAddIn
         ' before processFile returns.
         Call Shell(strEncodeparams, AppWinStyle.Hide, True)
 
-        processFile = True
+        processFile = IO.File.Exists(dFile)
 
     End Function
     ''' <summary>

@@ -50,7 +50,7 @@ Public Class LpacAddIn
 
         ' Waits for the encoder to exit before returning; its exit code is not read.
         Shell(encoder, AppWinStyle.Hide, True)
-        Return (True)
+        Return (IO.File.Exists(dFile))
 
 shellErrorHandler:
         Return (False)

@@ -57,7 +57,7 @@ Public Class Mp3TranscoderAddIn
         Shell(sParMP3, AppWinStyle.Hide, True)
 
 
-        Return (True)
+        Return (IO.File.Exists(dFile))
     End Function
 
     Public Function GetSuffix() As String Implements IPlugin.GetSuffix

@@ -53,8 +53,8 @@ Public Class clsDecoder
 		strTempFile = OutputFileName
 		Dim lpac As lpacDecoderReturn
 
-		' The DLL writes the wave file itself. This function returns True whatever code it
-		' reports.
+		' The DLL writes the wave file itself. This function returns True only when the call raised
+		' no error and the DLL reports success.
 		lpac = DecodePacFile_dll(InputFileName, strTempFile)
 		Select Case lpac
 			Case lpacDecoderReturn.deCRCFaild
@@ -69,7 +69,7 @@ Public Class clsDecoder
 
 		End Select
 
-		Return True
+		Return Err.Number = 0 And lpac = lpacDecoderReturn.deSuccessfull
 	End Function
 
 	'----------------------------------------------------------------
@@ -87,7 +87,7 @@ Public Class clsDecoder
 		' The window is hidden and the call waits for the tool to exit, so the output file is
 		' finished once this returns.
 		Shell(stemp, 0, True)
-		Return True
+		Return File.Exists(OutputFileName)
 	End Function
 
 	Public Function DecoderTAK(ByVal strTempFile As String) As Boolean
@@ -97,7 +97,7 @@ Public Class clsDecoder
 		strTempFile = OutputFileName
 		stemp = strC & "-d -wm0 " & """" & InputFileName & """" & " " & """" & strTempFile & """"
 		Shell(stemp, 0, True)
-		Return True
+		Return File.Exists(OutputFileName)
 	End Function
 
 	Public Function DecoderALS(ByVal strTempFile As String) As Boolean
@@ -108,7 +108,7 @@ Public Class clsDecoder
 		Stemp = strc & "-x " & """" & InputFileName & """" & " " & """" & strTempFile & """"
 		Shell(Stemp, 0, True)
 
-		Return True
+		Return File.Exists(OutputFileName)
 	End Function
 
 	Public Function DecoderRKA(ByVal strTempFile As String) As Boolean
@@ -119,7 +119,7 @@ Public Class clsDecoder
 		Stemp = srtRKAU & " " & """" & InputFileName & """" & " " & """" & strTempFile & """"
 
 		Shell(Stemp, 0, True)
-		Return True
+		Return File.Exists(OutputFileName)
 	End Function
 
 	Public Function Decode() As Boolean
@@ -130,6 +130,7 @@ Public Class clsDecoder
 		Dim flength As Long
 		Dim strTempFile As String = ""
 		Dim w As WaveWriter
+		Dim bDecoded As Boolean = True
 
 		Fl = My.Computer.FileSystem.GetFileInfo(InputFileName)
 		strDS = LCase(Fl.Extension)
@@ -172,21 +173,21 @@ Public Class clsDecoder
 			Case ".cda"
 				strm = BassCd.BASS_CD_StreamCreateFile(InputFileName, BASSFlag.BASS_STREAM_DECODE)
 			Case ".pac" ' LPAC Decoder
-				DecoderLPAC(strTempFile)
+				bDecoded = DecoderLPAC(strTempFile)
 				' External decoders write the output file themselves, so the read loop is skipped
 				' and only BASS is released.
 				GoTo FREEBASS
 			Case ".shn" 'shorten decoder
-				DecoderSHN(strTempFile)
+				bDecoded = DecoderSHN(strTempFile)
 				GoTo FREEBASS
 			Case ".als" ' MPEG-4 ALS Decoder
-				DecoderALS(strTempFile)
+				bDecoded = DecoderALS(strTempFile)
 				GoTo FREEBASS
 			Case ".rka" ' RKAU Decoder
-				DecoderRKA(strTempFile)
+				bDecoded = DecoderRKA(strTempFile)
 				GoTo FREEBASS
 			Case ".tak"
-				DecoderTAK(strTempFile)
+				bDecoded = DecoderTAK(strTempFile)
 				GoTo FREEBASS
 		End Select
 
@@ -224,7 +225,7 @@ FREEBASS:
 		On Error Resume Next
 		Bass.BASS_Free()
 		OutputFileName = strTempFile
-		Return True
+		Return bDecoded
 0:
 		Return False
 
@@ -239,7 +240,7 @@ FREEBASS:
 		strTempFile = OutputFileName
 		strCLI = strGX & "D,PCM," & InputFileName & "," & strTempFile & ",0,0,0,0,0)"
 		Shell(strCLI, 0, True)
-		Return True
+		Return File.Exists(OutputFileName)
 	End Function
 
 	''' <summary>
@@ -248,7 +249,7 @@ FREEBASS:
 	''' </summary>
 	Public Function GetDecoderSupportedFormats() As String
 		Dim formats = ".mp3,.mp2,.mp1,.wav,.aiff,.ogg,.flac,.mpc,.mpp,.mp+,.ofr,.ofs,.tta,.wv,.mp4,.aac,.m4a,.mov"
-		formats = formats + ",.ape,.apl,.spx,.la,.cda,.shn,.pac,.als,.rka,.tak"
+		formats = formats + ",.ape,.apl,.spx,.cda,.shn,.pac,.als,.rka,.tak"
 		Return formats
 	End Function
 

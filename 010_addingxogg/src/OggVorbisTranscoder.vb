@@ -64,7 +64,7 @@ Public Class OggVorbisTranscoder
         ' Wait is True, so this blocks until oggenc exits.
         ret = Shell(cmdline, AppWinStyle.Hide, True)
 
-        retVal = True
+        retVal = IO.File.Exists(dFile)
 
         Return retVal
     End Function

@@ -64,8 +64,8 @@ Public Class MusePackPlugin
         ' Waits with the window hidden until the encoder exits, so the caller blocks for the whole
         ' encode.
         Shell(appstring, AppWinStyle.Hide, True)
-        ' True is returned once the encoder has exited, whatever its result.
-        Return True
+        ' The encoder's exit code is not read: True means it wrote the destination file.
+        Return IO.File.Exists(dFile)
     End Function
 
     Public Function GetSuffix() As String Implements AddIns.Interfaces.IPlugin.GetSuffix

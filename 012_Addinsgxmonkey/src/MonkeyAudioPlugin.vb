@@ -56,11 +56,11 @@ Public Class MonkeyAudioPlugin
         CommandLine = My.Application.Info.DirectoryPath + "\Encoder\mac.exe " & _
             """" & sFile & """" & " " & """" & dFile & """" & " -c" & CreateapeRules()
 
-        MsgBox(CommandLine)
+        Debug.Print(CommandLine)
         ' Waits for the encoder to exit, so it has finished by the time processFile returns.
         Shell(CommandLine, AppWinStyle.Hide, True)
 
-        Return True
+        Return IO.File.Exists(dFile)
     End Function
 
     Public Function GetSuffix() As String Implements IPlugin.GetSuffix

@@ -37,8 +37,8 @@ Public Class Mp2AddIn
     End Property
 
     Public Function processFile() As Boolean Implements IPlugin.processFile
-        ' Only errors raised while starting or waiting return False. True means the encoder
-        ' exited, not that a file was written.
+        ' Errors raised while starting or waiting return False. True means the encoder exited
+        ' and the destination file exists.
         On Error GoTo Err
         Dim sPath As String = My.Application.Info.DirectoryPath
         ' Blocks with no timeout until the encoder exits, with its window hidden. The file paths
@@ -46,7 +46,7 @@ Public Class Mp2AddIn
         Shell(sPath & "\Encoder\tooLame.exe " & _
             CreateMP2Rule() & " """ _
             & sFile & """ """ & dFile & """", AppWinStyle.Hide, True, -1)
-        Return True
+        Return IO.File.Exists(dFile)
 Err:
         Return False
     End Function

@@ -48,9 +48,10 @@ Public Class TakEncoderAddIn
         strCMD = My.Application.Info.DirectoryPath & "\Encoder\takc.exe "
         strCMD &= " " & CreateTAK() & " " & """" & sFile & """" & " " & """" & dFile & """"
         ' Shell waits for takc to exit, with its window hidden, so the destination is fully
-        ' written when this returns. The encoder's exit status is not read.
+        ' written when this returns. The encoder's exit status is not read: True means the
+        ' destination file exists.
         Shell(strCMD, vbHide, True)
-        processFile = True
+        processFile = IO.File.Exists(dFile)
     End Function
 
     Public Function GetSuffix() As String Implements AddIns.Interfaces.IFormat.GetSuffix

@@ -58,6 +58,8 @@ Public Class WmaTranscoderPlugin
         Dim encWMA As New Un4seen.Bass.Misc.EncoderWMA(stream0)
         If encWMA.EncoderExists = False Then
             MsgBox("No WMA Encoder found on this system.", MsgBoxStyle.Critical, "Error")
+            Un4seen.Bass.Bass.BASS_StreamFree(stream0)
+            Un4seen.Bass.Bass.BASS_Free()
             Return False
         End If
 
@@ -92,7 +94,13 @@ Public Class WmaTranscoderPlugin
 
         End If
 
-        encWMA.Start(Nothing, IntPtr.Zero, False)
+        ' The encoder does not start without a stream (the source could not be read) or when it
+        ' cannot write the output file.
+        If encWMA.Start(Nothing, IntPtr.Zero, False) = False Then
+            Un4seen.Bass.Bass.BASS_StreamFree(stream0)
+            Un4seen.Bass.Bass.BASS_Free()
+            Return False
+        End If
         ' VB sizes the array by its upper bound, so it holds 65537 bytes.
         Dim buffer(65536) As Byte
         Dim result As Integer = 0

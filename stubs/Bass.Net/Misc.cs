@@ -124,6 +124,9 @@ namespace Un4seen.Bass.Misc
         {
             Channel source = Bass.Find(channel);
             if (source == null) return false;
+            // As the real encoder does, the output file is opened when the encoder starts.
+            try { File.Create(OutputFile).Dispose(); }
+            catch (Exception e) when (e is IOException || e is UnauthorizedAccessException) { return false; }
             pcm = new MemoryStream();
             source.Tap = pcm;
             return true;
