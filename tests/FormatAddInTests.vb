@@ -2,7 +2,8 @@ Imports AddIns.Interfaces
 Imports Xunit
 
 ''' <summary>
-''' What every add-in offers the host: its description, printed by the example host, and its About box.
+''' What every add-in offers the host: its description, printed by the example host, its About box,
+''' and a False result when its encoder wrote no file.
 ''' </summary>
 Public Class FormatAddInTests
 
