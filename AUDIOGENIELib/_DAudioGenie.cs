@@ -5,14 +5,14 @@ namespace AUDIOGENIELib
 	using System.Runtime.InteropServices;
 
 	/// <summary>
-	/// Interface type 2 is IDispatch-only, so every call goes through IDispatch::Invoke and the
+	/// The interface is IDispatch-only, so every call goes through IDispatch::Invoke and the
 	/// DispId picks the member. The order of declarations here does not matter, but each DispId
 	/// must match the component's type library. Renumbering one would silently call a different
 	/// member or fail at run time.
 	/// </summary>
 	[Guid("D3F72EE7-00EF-4379-920B-6DF0F546E98B")]
-	[TypeLibType(4112)]
-	[InterfaceType(2)]
+	[TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDispatchable)]
+	[InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [ComImport]
 	public partial interface _DAudioGenie
 	{

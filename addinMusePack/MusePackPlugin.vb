@@ -80,9 +80,9 @@ Public Class MusePackPlugin
     Public Sub About() Implements AddIns.Interfaces.IPlugin.About
         Dim strAbout As String
 
-        strAbout = "GermaniX Transcoder MusePack Addin" & Chr(10)
-        strAbout = strAbout & "(C) 2007 by Alex Sample" & Chr(10)
-        strAbout = strAbout & "All rights reserved" & Chr(10)
+        strAbout = "GermaniX Transcoder MusePack Addin" & vbLf
+        strAbout = strAbout & "(C) 2007 by Alex Sample" & vbLf
+        strAbout = strAbout & "All rights reserved" & vbLf
 
         MsgBox(strAbout, MsgBoxStyle.Information, "About")
     End Sub

@@ -64,13 +64,13 @@ Public Class TtaTranscoderAddIn
         If value Is Nothing Then value = ""
         Dim sb As New System.Text.StringBuilder()
         Dim backslashes As Integer = 0
-        sb.Append(Chr(34))
+        sb.Append(ControlChars.Quote)
         For Each c As Char In value
             If c = "\"c Then
                 ' Backslashes are counted, not written, until the next character shows whether
                 ' they precede a quote.
                 backslashes += 1
-            ElseIf c = Chr(34) Then
+            ElseIf c = ControlChars.Quote Then
                 ' Double the run and add one to escape the quote: a\"b becomes a\\\"b.
                 sb.Append("\"c, backslashes * 2 + 1)
                 sb.Append(c)
@@ -84,7 +84,7 @@ Public Class TtaTranscoderAddIn
         ' A trailing run is doubled so it does not escape the closing quote: C:\dir\ becomes
         ' "C:\dir\\".
         sb.Append("\"c, backslashes * 2)
-        sb.Append(Chr(34))
+        sb.Append(ControlChars.Quote)
         Return sb.ToString()
     End Function
     Function GetSuffix() As String Implements IPlugin.GetSuffix

@@ -46,7 +46,7 @@ Public Class LpacAddIn
         pEXEFile = My.Application.Info.DirectoryPath
         ' Both paths are wrapped in double quotes so paths with spaces stay single arguments; the
         ' encoder must sit in an Encoder folder under the application directory.
-        encoder = pEXEFile + "\Encoder\" + "flac.exe" + " -s -f " + CreateFlacRules() + " " + Chr(34) + sFile + Chr(34) + " -o " + Chr(34) + dFile + Chr(34)
+        encoder = pEXEFile + "\Encoder\" + "flac.exe" + " -s -f " + CreateFlacRules() + " " + ControlChars.Quote + sFile + ControlChars.Quote + " -o " + ControlChars.Quote + dFile + ControlChars.Quote
 
         ' Waits for the encoder to exit before returning; its exit code is not read.
         Shell(encoder, AppWinStyle.Hide, True)

@@ -168,9 +168,9 @@ Public Class player
     End Sub
 
     Private Sub ToolStripButton6_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton6.Click
-        Dim myMessage As String = "PelraVex Transcoder Mini Player Plugin" & Chr(10)
-        myMessage &= "(C) 2007 by Max Mustermann" & Chr(10)
-        myMessage &= "All rights reserved" & Chr(10)
+        Dim myMessage As String = "PelraVex Transcoder Mini Player Plugin" & vbLf
+        myMessage &= "(C) 2007 by Max Mustermann" & vbLf
+        myMessage &= "All rights reserved" & vbLf
         MsgBox(myMessage, MsgBoxStyle.ApplicationModal + MsgBoxStyle.Information, "About")
     End Sub
 End Class

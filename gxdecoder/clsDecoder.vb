@@ -86,7 +86,7 @@ Public Class clsDecoder
 
 		' The window is hidden and the call waits for the tool to exit, so the output file is
 		' finished once this returns.
-		Shell(stemp, 0, True)
+		Shell(stemp, AppWinStyle.Hide, True)
 		Return File.Exists(OutputFileName)
 	End Function
 
@@ -96,7 +96,7 @@ Public Class clsDecoder
 		strC = My.Application.Info.DirectoryPath & "\Encoder\" & "takc.exe" & " "
 		strTempFile = OutputFileName
 		stemp = strC & "-d -wm0 " & """" & InputFileName & """" & " " & """" & strTempFile & """"
-		Shell(stemp, 0, True)
+		Shell(stemp, AppWinStyle.Hide, True)
 		Return File.Exists(OutputFileName)
 	End Function
 
@@ -106,7 +106,7 @@ Public Class clsDecoder
 		strc = My.Application.Info.DirectoryPath & "\Encoder\" & "mp4als.exe" & " "
 		strTempFile = OutputFileName
 		Stemp = strc & "-x " & """" & InputFileName & """" & " " & """" & strTempFile & """"
-		Shell(Stemp, 0, True)
+		Shell(Stemp, AppWinStyle.Hide, True)
 
 		Return File.Exists(OutputFileName)
 	End Function
@@ -118,7 +118,7 @@ Public Class clsDecoder
 		strTempFile = OutputFileName
 		Stemp = srtRKAU & " " & """" & InputFileName & """" & " " & """" & strTempFile & """"
 
-		Shell(Stemp, 0, True)
+		Shell(Stemp, AppWinStyle.Hide, True)
 		Return File.Exists(OutputFileName)
 	End Function
 
@@ -239,7 +239,7 @@ FREEBASS:
 
 		strTempFile = OutputFileName
 		strCLI = strGX & "D,PCM," & InputFileName & "," & strTempFile & ",0,0,0,0,0)"
-		Shell(strCLI, 0, True)
+		Shell(strCLI, AppWinStyle.Hide, True)
 		Return File.Exists(OutputFileName)
 	End Function
 
