@@ -19,8 +19,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("AUDIOFormatIsValid", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal = this.ocx.AUDIOFormatIsValid();
-            return retVal;
+            return this.ocx.AUDIOFormatIsValid();
         }
 
         /// <summary>
@@ -32,8 +31,7 @@ namespace AxAUDIOGENIELib {
             }
             // The size comes back as a 32-bit int, so this wrapper cannot report a value above
             // int.MaxValue.
-            int retVal = this.ocx.AUDIOGetFileSize();
-            return retVal;
+            return this.ocx.AUDIOGetFileSize();
         }
 
         /// <summary>
@@ -43,8 +41,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("FLACGetBitsPerSample", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FLACGetBitsPerSample();
-            return retVal;
+            return this.ocx.FLACGetBitsPerSample();
         }
 
         /// <summary>
@@ -54,8 +51,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("FLACGetSamples", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FLACGetSamples();
-            return retVal;
+            return this.ocx.FLACGetSamples();
         }
 
         /// <summary>
@@ -65,8 +61,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("FLACGetMinBlockSize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FLACGetMinBlockSize();
-            return retVal;
+            return this.ocx.FLACGetMinBlockSize();
         }
 
         /// <summary>
@@ -76,8 +71,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("FLACGetMaxBlockSize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FLACGetMaxBlockSize();
-            return retVal;
+            return this.ocx.FLACGetMaxBlockSize();
         }
 
         /// <summary>
@@ -87,8 +81,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("FLACGetMinFrameSize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FLACGetMinFrameSize();
-            return retVal;
+            return this.ocx.FLACGetMinFrameSize();
         }
 
         /// <summary>
@@ -98,8 +91,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("FLACGetMaxFrameSize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.FLACGetMaxFrameSize();
-            return retVal;
+            return this.ocx.FLACGetMaxFrameSize();
         }
 
         /// <summary>
@@ -112,8 +104,7 @@ namespace AxAUDIOGENIELib {
             // The short result is passed back to the caller unchanged. This wrapper does not
             // interpret it and throws nothing beyond the null-ocx check, so callers must inspect
             // the result themselves.
-            short retVal = this.ocx.FLACSaveChangesToFile(fileName);
-            return retVal;
+            return this.ocx.FLACSaveChangesToFile(fileName);
         }
 
         /// <summary>
@@ -123,8 +114,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("MONKEYGetBits", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short retVal = this.ocx.MONKEYGetBits();
-            return retVal;
+            return this.ocx.MONKEYGetBits();
         }
 
         /// <summary>
@@ -134,8 +124,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("MONKEYGetCompression", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string retVal = this.ocx.MONKEYGetCompression();
-            return retVal;
+            return this.ocx.MONKEYGetCompression();
         }
 
         /// <summary>
@@ -145,8 +134,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("MONKEYGetFrames", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.MONKEYGetFrames();
-            return retVal;
+            return this.ocx.MONKEYGetFrames();
         }
 
         /// <summary>
@@ -156,10 +144,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("MONKEYGetPeak", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The value from the component is cast explicitly to float before it is returned. The
-            // same pattern is used for the other ratio and peak getters.
-            float retVal = ((float)(this.ocx.MONKEYGetPeak()));
-            return retVal;
+            return this.ocx.MONKEYGetPeak();
         }
 
         /// <summary>
@@ -169,8 +154,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("MONKEYGetSamples", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.MONKEYGetSamples();
-            return retVal;
+            return this.ocx.MONKEYGetSamples();
         }
 
         /// <summary>
@@ -180,8 +164,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("MONKEYGetSamplesPerFrame", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.MONKEYGetSamplesPerFrame();
-            return retVal;
+            return this.ocx.MONKEYGetSamplesPerFrame();
         }
 
         /// <summary>
@@ -191,8 +174,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("MONKEYGetCompressionRatio", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            float retVal = ((float)(this.ocx.MONKEYGetCompressionRatio()));
-            return retVal;
+            return this.ocx.MONKEYGetCompressionRatio();
         }
 
         /// <summary>
@@ -202,8 +184,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("FLACGetCompressionRatio", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            float retVal = ((float)(this.ocx.FLACGetCompressionRatio()));
-            return retVal;
+            return this.ocx.FLACGetCompressionRatio();
         }
 
         /// <summary>
@@ -213,8 +194,7 @@ namespace AxAUDIOGENIELib {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("MP4GetPictureCount", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int retVal = this.ocx.MP4GetPictureCount();
-            return retVal;
+            return this.ocx.MP4GetPictureCount();
         }
 
         /// <summary>
@@ -233,8 +213,7 @@ namespace AxAUDIOGENIELib {
             // fileName and index are forwarded as given, with no range check against
             // MP4GetPictureCount. Any handling of an out-of-range index is left to the component,
             // and the short result is returned unchanged.
-            short retVal = this.ocx.MP4LoadPicture(fileName, index);
-            return retVal;
+            return this.ocx.MP4LoadPicture(fileName, index);
         }
 
         /// <summary>

@@ -411,10 +411,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetUserText", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.ID3V2GetUserText(index);
-            // The result is held in a local and returned unchanged; no conversion happens between
-            // the COM call and the caller.
-            return returnValue;
+            return this.ocx.ID3V2GetUserText(index);
         }
         
         /// <summary>
@@ -427,8 +424,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetUserTexts", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2GetUserTexts();
-            return returnValue;
+            return this.ocx.ID3V2GetUserTexts();
         }
         
         /// <summary>
@@ -441,8 +437,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2SetUserURL", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2SetUserURL(index, description, text);
-            return returnValue;
+            return this.ocx.ID3V2SetUserURL(index, description, text);
         }
         
         public virtual string ID3V2GetUserURLDescription(short index)
@@ -451,8 +446,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetUserURLDescription", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.ID3V2GetUserURLDescription(index);
-            return returnValue;
+            return this.ocx.ID3V2GetUserURLDescription(index);
         }
         
         public virtual string ID3V2GetUserURL(short index)
@@ -461,8 +455,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetUserURL", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.ID3V2GetUserURL(index);
-            return returnValue;
+            return this.ocx.ID3V2GetUserURL(index);
         }
         
         public virtual short ID3V2GetUserURLs()
@@ -471,8 +464,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetUserURLs", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2GetUserURLs();
-            return returnValue;
+            return this.ocx.ID3V2GetUserURLs();
         }
         
         /// <summary>
@@ -486,8 +478,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2RemoveTagFromFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2RemoveTagFromFile(fileName);
-            return returnValue;
+            return this.ocx.ID3V2RemoveTagFromFile(fileName);
         }
         
         /// <summary>
@@ -500,8 +491,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2SaveChangesToFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2SaveChangesToFile(fileName);
-            return returnValue;
+            return this.ocx.ID3V2SaveChangesToFile(fileName);
         }
         
         /// <summary>
@@ -514,8 +504,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("APESaveChangesToFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.APESaveChangesToFile(fileName);
-            return returnValue;
+            return this.ocx.APESaveChangesToFile(fileName);
         }
         
         /// <summary>
@@ -528,8 +517,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V1GetGenreItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.ID3V1GetGenreItem(number);
-            return returnValue;
+            return this.ocx.ID3V1GetGenreItem(number);
         }
         
         public virtual short ID3V1GetGenres()
@@ -538,8 +526,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V1GetGenres", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V1GetGenres();
-            return returnValue;
+            return this.ocx.ID3V1GetGenres();
         }
         
         /// <summary>
@@ -552,8 +539,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AUDIOAnalyzeFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.AUDIOAnalyzeFile(fileName);
-            return returnValue;
+            return this.ocx.AUDIOAnalyzeFile(fileName);
         }
         
         /// <summary>
@@ -566,8 +552,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AUDIOSaveChangesToFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.AUDIOSaveChangesToFile(fileName);
-            return returnValue;
+            return this.ocx.AUDIOSaveChangesToFile(fileName);
         }
         
         public virtual string GetAudioGenieVersion()
@@ -576,8 +561,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("GetAudioGenieVersion", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.GetAudioGenieVersion();
-            return returnValue;
+            return this.ocx.GetAudioGenieVersion();
         }
         
         /// <summary>
@@ -590,8 +574,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WMASaveChangesToFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.WMASaveChangesToFile(fileName);
-            return returnValue;
+            return this.ocx.WMASaveChangesToFile(fileName);
         }
         
         /// <summary>
@@ -604,8 +587,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetSyncLyric", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.ID3V2GetSyncLyric(index);
-            return returnValue;
+            return this.ocx.ID3V2GetSyncLyric(index);
         }
         
         public virtual short ID3V2GetSyncLyrics()
@@ -614,8 +596,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetSyncLyrics", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2GetSyncLyrics();
-            return returnValue;
+            return this.ocx.ID3V2GetSyncLyrics();
         }
         
         public virtual string ID3V2GetSyncLyricDescription(short index)
@@ -624,8 +605,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetSyncLyricDescription", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.ID3V2GetSyncLyricDescription(index);
-            return returnValue;
+            return this.ocx.ID3V2GetSyncLyricDescription(index);
         }
         
         public virtual string ID3V2GetSyncLyricLanguage(short index)
@@ -634,8 +614,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetSyncLyricLanguage", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.ID3V2GetSyncLyricLanguage(index);
-            return returnValue;
+            return this.ocx.ID3V2GetSyncLyricLanguage(index);
         }
         
         public virtual short ID3V2GetSyncLyricTimeFormat(short index)
@@ -644,8 +623,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetSyncLyricTimeFormat", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2GetSyncLyricTimeFormat(index);
-            return returnValue;
+            return this.ocx.ID3V2GetSyncLyricTimeFormat(index);
         }
         
         public virtual short ID3V2GetSyncLyricContentType(short index)
@@ -654,8 +632,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetSyncLyricContentType", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2GetSyncLyricContentType(index);
-            return returnValue;
+            return this.ocx.ID3V2GetSyncLyricContentType(index);
         }
         
         /// <summary>
@@ -668,7 +645,6 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2DeleteSyncLyrics", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The void call forwards directly, so there is no local result to hand back.
             this.ocx.ID3V2DeleteSyncLyrics();
         }
         
@@ -683,8 +659,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2SetSyncLyric", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2SetSyncLyric(index, language, description, text, contentType, timeStampFormat);
-            return returnValue;
+            return this.ocx.ID3V2SetSyncLyric(index, language, description, text, contentType, timeStampFormat);
         }
         
         /// <summary>
@@ -697,8 +672,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetPictures", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2GetPictures();
-            return returnValue;
+            return this.ocx.ID3V2GetPictures();
         }
         
         public virtual string ID3V2GetPictureDescription(short index)
@@ -707,8 +681,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetPictureDescription", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.ID3V2GetPictureDescription(index);
-            return returnValue;
+            return this.ocx.ID3V2GetPictureDescription(index);
         }
         
         public virtual short ID3V2GetPictureType(short index)
@@ -717,8 +690,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetPictureType", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2GetPictureType(index);
-            return returnValue;
+            return this.ocx.ID3V2GetPictureType(index);
         }
         
         /// <summary>
@@ -731,8 +703,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetPicture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2GetPicture(index, fileName);
-            return returnValue;
+            return this.ocx.ID3V2GetPicture(index, fileName);
         }
         
         public virtual string ID3V2GetPictureMime(short index)
@@ -741,8 +712,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetPictureMime", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.ID3V2GetPictureMime(index);
-            return returnValue;
+            return this.ocx.ID3V2GetPictureMime(index);
         }
         
         /// <summary>
@@ -768,8 +738,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2DeletePicture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2DeletePicture(index);
-            return returnValue;
+            return this.ocx.ID3V2DeletePicture(index);
         }
         
         /// <summary>
@@ -782,8 +751,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2SetPicture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2SetPicture(fileName, description, index, pictureType, asLink);
-            return returnValue;
+            return this.ocx.ID3V2SetPicture(fileName, description, index, pictureType, asLink);
         }
         
         /// <summary>
@@ -796,8 +764,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("APEGetItemKeys", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.APEGetItemKeys();
-            return returnValue;
+            return this.ocx.APEGetItemKeys();
         }
         
         /// <summary>
@@ -811,8 +778,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("get_APEUserItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.get_APEUserItem(itemKey);
-            return returnValue;
+            return this.ocx.get_APEUserItem(itemKey);
         }
         
         /// <summary>
@@ -839,8 +805,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WAVGetFormat", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.WAVGetFormat();
-            return returnValue;
+            return this.ocx.WAVGetFormat();
         }
         
         public virtual short WAVGetFormatID()
@@ -849,8 +814,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WAVGetFormatID", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.WAVGetFormatID();
-            return returnValue;
+            return this.ocx.WAVGetFormatID();
         }
         
         public virtual string OGGGetItemKeys()
@@ -859,8 +823,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("OGGGetItemKeys", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.OGGGetItemKeys();
-            return returnValue;
+            return this.ocx.OGGGetItemKeys();
         }
         
         public virtual string FLACGetItemKeys()
@@ -869,8 +832,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("FLACGetItemKeys", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.FLACGetItemKeys();
-            return returnValue;
+            return this.ocx.FLACGetItemKeys();
         }
         
         /// <summary>
@@ -883,8 +845,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("get_OGGUserItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.get_OGGUserItem(itemKey);
-            return returnValue;
+            return this.ocx.get_OGGUserItem(itemKey);
         }
         
         /// <summary>
@@ -910,8 +871,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("get_FLACUserItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.get_FLACUserItem(itemKey);
-            return returnValue;
+            return this.ocx.get_FLACUserItem(itemKey);
         }
         
         /// <summary>
@@ -937,8 +897,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2SetPopularimeter", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2SetPopularimeter(index, email, rating, counter);
-            return returnValue;
+            return this.ocx.ID3V2SetPopularimeter(index, email, rating, counter);
         }
         
         /// <summary>
@@ -950,8 +909,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetPopularimeters", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2GetPopularimeters();
-            return returnValue;
+            return this.ocx.ID3V2GetPopularimeters();
         }
         
         public virtual string ID3V2GetPopularimeterEmail(short index)
@@ -960,8 +918,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetPopularimeterEmail", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string returnValue = this.ocx.ID3V2GetPopularimeterEmail(index);
-            return returnValue;
+            return this.ocx.ID3V2GetPopularimeterEmail(index);
         }
         
         public virtual short ID3V2GetPopularimeterRating(short index)
@@ -970,8 +927,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetPopularimeterRating", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short returnValue = this.ocx.ID3V2GetPopularimeterRating(index);
-            return returnValue;
+            return this.ocx.ID3V2GetPopularimeterRating(index);
         }
         
         /// <summary>
@@ -984,8 +940,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetPopularimeterCounter", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int returnValue = this.ocx.ID3V2GetPopularimeterCounter(index);
-            return returnValue;
+            return this.ocx.ID3V2GetPopularimeterCounter(index);
         }
     }
 }

@@ -37,10 +37,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WMAGetPicture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The result is kept in a local only so the value can be inspected before return.
-            // Returning the call directly would behave the same.
-            short ret_val_ = this.ocx.WMAGetPicture(index, pictureFileName);
-            return ret_val_;
+            return this.ocx.WMAGetPicture(index, pictureFileName);
         }
 
         public virtual string WMAGetPictureDescription(short index)
@@ -49,8 +46,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WMAGetPictureDescription", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.WMAGetPictureDescription(index);
-            return ret_val_;
+            return this.ocx.WMAGetPictureDescription(index);
         }
 
         public virtual string WMAGetPictureMime(short index)
@@ -59,8 +55,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WMAGetPictureMime", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.WMAGetPictureMime(index);
-            return ret_val_;
+            return this.ocx.WMAGetPictureMime(index);
         }
 
         public virtual short WMAGetPictureType(short index)
@@ -69,8 +64,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WMAGetPictureType", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.WMAGetPictureType(index);
-            return ret_val_;
+            return this.ocx.WMAGetPictureType(index);
         }
 
         /// <summary>
@@ -83,8 +77,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WMAGetPictures", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.WMAGetPictures();
-            return ret_val_;
+            return this.ocx.WMAGetPictures();
         }
 
         /// <summary>
@@ -98,8 +91,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WMASetPicture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.WMASetPicture(pictureFileName, description, index, pictureType);
-            return ret_val_;
+            return this.ocx.WMASetPicture(pictureFileName, description, index, pictureType);
         }
 
         /// <summary>
@@ -112,8 +104,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("get_WMAUserItem", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.get_WMAUserItem(itemKey);
-            return ret_val_;
+            return this.ocx.get_WMAUserItem(itemKey);
         }
 
         /// <summary>
@@ -139,8 +130,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WMAGetItemKeys", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.WMAGetItemKeys();
-            return ret_val_;
+            return this.ocx.WMAGetItemKeys();
         }
 
         /// <summary>
@@ -154,8 +144,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WMADeletePicture", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.WMADeletePicture(index);
-            return ret_val_;
+            return this.ocx.WMADeletePicture(index);
         }
 
         /// <summary>
@@ -181,8 +170,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGIsProtected", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.MPEGIsProtected();
-            return ret_val_;
+            return this.ocx.MPEGIsProtected();
         }
 
         public virtual string MPEGGetVersion()
@@ -191,8 +179,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGGetVersion", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.MPEGGetVersion();
-            return ret_val_;
+            return this.ocx.MPEGGetVersion();
         }
 
         /// <summary>
@@ -214,8 +201,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGIsCopyrighted", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.MPEGIsCopyrighted();
-            return ret_val_;
+            return this.ocx.MPEGIsCopyrighted();
         }
 
         public virtual short MPEGIsOriginal()
@@ -224,8 +210,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGIsOriginal", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.MPEGIsOriginal();
-            return ret_val_;
+            return this.ocx.MPEGIsOriginal();
         }
 
         public virtual short MPEGIsPadding()
@@ -234,8 +219,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGIsPadding", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.MPEGIsPadding();
-            return ret_val_;
+            return this.ocx.MPEGIsPadding();
         }
 
         public virtual short MPEGIsPrivate()
@@ -244,8 +228,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGIsPrivate", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.MPEGIsPrivate();
-            return ret_val_;
+            return this.ocx.MPEGIsPrivate();
         }
 
         public virtual string MPEGGetEmphasis()
@@ -254,8 +237,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGGetEmphasis", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.MPEGGetEmphasis();
-            return ret_val_;
+            return this.ocx.MPEGGetEmphasis();
         }
 
         public virtual string MPEGGetEncoder()
@@ -264,8 +246,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGGetEncoder", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.MPEGGetEncoder();
-            return ret_val_;
+            return this.ocx.MPEGGetEncoder();
         }
 
         public virtual int MPEGGetFramePosition()
@@ -274,8 +255,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGGetFramePosition", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.MPEGGetFramePosition();
-            return ret_val_;
+            return this.ocx.MPEGGetFramePosition();
         }
 
         public virtual int MPEGGetFrameSize()
@@ -284,8 +264,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGGetFrameSize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.MPEGGetFrameSize();
-            return ret_val_;
+            return this.ocx.MPEGGetFrameSize();
         }
 
         public virtual int MPEGGetFrames()
@@ -294,8 +273,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGGetFrames", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.MPEGGetFrames();
-            return ret_val_;
+            return this.ocx.MPEGGetFrames();
         }
 
         public virtual string MPEGGetLayer()
@@ -304,8 +282,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGGetLayer", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.MPEGGetLayer();
-            return ret_val_;
+            return this.ocx.MPEGGetLayer();
         }
 
         public virtual short MPEGIsVBR()
@@ -314,8 +291,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGIsVBR", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.MPEGIsVBR();
-            return ret_val_;
+            return this.ocx.MPEGIsVBR();
         }
 
         /// <summary>
@@ -329,8 +305,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGModifyCopyrightBit", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.MPEGModifyCopyrightBit(fileName, newValue);
-            return ret_val_;
+            return this.ocx.MPEGModifyCopyrightBit(fileName, newValue);
         }
 
         public virtual short MPEGModifyOriginalBit(string fileName, short newValue)
@@ -339,8 +314,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGModifyOriginalBit", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.MPEGModifyOriginalBit(fileName, newValue);
-            return ret_val_;
+            return this.ocx.MPEGModifyOriginalBit(fileName, newValue);
         }
 
         public virtual short MPEGModifyPrivateBit(string fileName, short newValue)
@@ -349,8 +323,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPEGModifyPrivateBit", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.MPEGModifyPrivateBit(fileName, newValue);
-            return ret_val_;
+            return this.ocx.MPEGModifyPrivateBit(fileName, newValue);
         }
 
         public virtual int MPPGetFrames()
@@ -359,8 +332,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPPGetFrames", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.MPPGetFrames();
-            return ret_val_;
+            return this.ocx.MPPGetFrames();
         }
 
         public virtual short MPPGetStreamVersion()
@@ -369,8 +341,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("MPPGetStreamVersion", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.MPPGetStreamVersion();
-            return ret_val_;
+            return this.ocx.MPPGetStreamVersion();
         }
 
         public virtual int OGGGetBitRateNominal()
@@ -379,8 +350,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("OGGGetBitRateNominal", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.OGGGetBitRateNominal();
-            return ret_val_;
+            return this.ocx.OGGGetBitRateNominal();
         }
 
         /// <summary>
@@ -394,8 +364,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("OGGSaveChangesToFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.OGGSaveChangesToFile(fileName);
-            return ret_val_;
+            return this.ocx.OGGSaveChangesToFile(fileName);
         }
 
         /// <summary>
@@ -408,8 +377,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("OGGRemoveTagFromFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.OGGRemoveTagFromFile(fileName);
-            return ret_val_;
+            return this.ocx.OGGRemoveTagFromFile(fileName);
         }
 
         public virtual int WAVGetBitsPerSample()
@@ -418,8 +386,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WAVGetBitsPerSample", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.WAVGetBitsPerSample();
-            return ret_val_;
+            return this.ocx.WAVGetBitsPerSample();
         }
 
         public virtual int WAVGetBlockAlign()
@@ -428,8 +395,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WAVGetBlockAlign", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.WAVGetBlockAlign();
-            return ret_val_;
+            return this.ocx.WAVGetBlockAlign();
         }
 
         public virtual int WAVGetBytesPerSecond()
@@ -438,8 +404,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WAVGetBytesPerSecond", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.WAVGetBytesPerSecond();
-            return ret_val_;
+            return this.ocx.WAVGetBytesPerSecond();
         }
 
         public virtual int WAVGetChannels()
@@ -448,8 +413,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WAVGetChannels", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.WAVGetChannels();
-            return ret_val_;
+            return this.ocx.WAVGetChannels();
         }
 
         public virtual int WAVGetHeaderSize()
@@ -458,8 +422,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("WAVGetHeaderSize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.WAVGetHeaderSize();
-            return ret_val_;
+            return this.ocx.WAVGetHeaderSize();
         }
 
         /// <summary>
@@ -480,8 +443,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("APEGetSize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.APEGetSize();
-            return ret_val_;
+            return this.ocx.APEGetSize();
         }
 
         public virtual short APEExists()
@@ -490,8 +452,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("APEExists", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.APEExists();
-            return ret_val_;
+            return this.ocx.APEExists();
         }
 
         public virtual string APEGetVersion()
@@ -500,8 +461,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("APEGetVersion", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.APEGetVersion();
-            return ret_val_;
+            return this.ocx.APEGetVersion();
         }
 
         public virtual short APERemoveTagFromFile(string fileName)
@@ -510,8 +470,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("APERemoveTagFromFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.APERemoveTagFromFile(fileName);
-            return ret_val_;
+            return this.ocx.APERemoveTagFromFile(fileName);
         }
 
         public virtual short ID3V1Exists()
@@ -520,8 +479,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V1Exists", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V1Exists();
-            return ret_val_;
+            return this.ocx.ID3V1Exists();
         }
 
         public virtual string ID3V1GetVersion()
@@ -530,8 +488,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V1GetVersion", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V1GetVersion();
-            return ret_val_;
+            return this.ocx.ID3V1GetVersion();
         }
 
         /// <summary>
@@ -545,8 +502,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V1RemoveTagFromFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V1RemoveTagFromFile(fileName);
-            return ret_val_;
+            return this.ocx.ID3V1RemoveTagFromFile(fileName);
         }
 
         public virtual short ID3V1SaveChangesToFile(string fileName)
@@ -555,8 +511,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V1SaveChangesToFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V1SaveChangesToFile(fileName);
-            return ret_val_;
+            return this.ocx.ID3V1SaveChangesToFile(fileName);
         }
 
         public virtual short LYRICSExists()
@@ -565,8 +520,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("LYRICSExists", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.LYRICSExists();
-            return ret_val_;
+            return this.ocx.LYRICSExists();
         }
 
         public virtual int LYRICSGetSize()
@@ -575,8 +529,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("LYRICSGetSize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.LYRICSGetSize();
-            return ret_val_;
+            return this.ocx.LYRICSGetSize();
         }
 
         public virtual int LYRICSGetStartPosition()
@@ -585,8 +538,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("LYRICSGetStartPosition", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.LYRICSGetStartPosition();
-            return ret_val_;
+            return this.ocx.LYRICSGetStartPosition();
         }
 
         public virtual string LYRICSGetVersion()
@@ -595,8 +547,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("LYRICSGetVersion", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.LYRICSGetVersion();
-            return ret_val_;
+            return this.ocx.LYRICSGetVersion();
         }
 
         public virtual short LYRICSRemoveTagFromFile(string fileName)
@@ -605,8 +556,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("LYRICSRemoveTagFromFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.LYRICSRemoveTagFromFile(fileName);
-            return ret_val_;
+            return this.ocx.LYRICSRemoveTagFromFile(fileName);
         }
 
         public virtual short LYRICSSaveChangesToFile(string fileName)
@@ -615,8 +565,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("LYRICSSaveChangesToFile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.LYRICSSaveChangesToFile(fileName);
-            return ret_val_;
+            return this.ocx.LYRICSSaveChangesToFile(fileName);
         }
 
         public virtual short ID3V2Exists()
@@ -625,8 +574,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2Exists", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V2Exists();
-            return ret_val_;
+            return this.ocx.ID3V2Exists();
         }
 
         public virtual int ID3V2GetSize()
@@ -635,8 +583,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetSize", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.ID3V2GetSize();
-            return ret_val_;
+            return this.ocx.ID3V2GetSize();
         }
 
         public virtual string ID3V2GetVersion()
@@ -645,8 +592,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetVersion", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V2GetVersion();
-            return ret_val_;
+            return this.ocx.ID3V2GetVersion();
         }
 
         /// <summary>
@@ -659,8 +605,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2SetComment", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V2SetComment(index, language, description, text);
-            return ret_val_;
+            return this.ocx.ID3V2SetComment(index, language, description, text);
         }
 
         public virtual string ID3V2GetCommentDescription(short index)
@@ -669,8 +614,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetCommentDescription", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V2GetCommentDescription(index);
-            return ret_val_;
+            return this.ocx.ID3V2GetCommentDescription(index);
         }
 
         public virtual string ID3V2GetCommentLanguage(short index)
@@ -679,8 +623,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetCommentLanguage", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V2GetCommentLanguage(index);
-            return ret_val_;
+            return this.ocx.ID3V2GetCommentLanguage(index);
         }
 
         public virtual string ID3V2GetComment(short index)
@@ -689,8 +632,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetComment", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V2GetComment(index);
-            return ret_val_;
+            return this.ocx.ID3V2GetComment(index);
         }
 
         /// <summary>
@@ -703,8 +645,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetComments", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V2GetComments();
-            return ret_val_;
+            return this.ocx.ID3V2GetComments();
         }
 
         /// <summary>
@@ -767,8 +708,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2SetLyric", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V2SetLyric(index, language, description, text);
-            return ret_val_;
+            return this.ocx.ID3V2SetLyric(index, language, description, text);
         }
 
         public virtual string ID3V2GetLyricDescription(short index)
@@ -777,8 +717,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetLyricDescription", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V2GetLyricDescription(index);
-            return ret_val_;
+            return this.ocx.ID3V2GetLyricDescription(index);
         }
 
         public virtual string ID3V2GetLyricLanguage(short index)
@@ -787,8 +726,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetLyricLanguage", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V2GetLyricLanguage(index);
-            return ret_val_;
+            return this.ocx.ID3V2GetLyricLanguage(index);
         }
 
         public virtual string ID3V2GetLyric(short index)
@@ -797,8 +735,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetLyric", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V2GetLyric(index);
-            return ret_val_;
+            return this.ocx.ID3V2GetLyric(index);
         }
 
         public virtual short ID3V2GetLyrics()
@@ -807,8 +744,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetLyrics", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V2GetLyrics();
-            return ret_val_;
+            return this.ocx.ID3V2GetLyrics();
         }
 
         /// <summary>
@@ -821,8 +757,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2SetUserFrame", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V2SetUserFrame(index, language, text);
-            return ret_val_;
+            return this.ocx.ID3V2SetUserFrame(index, language, text);
         }
 
         public virtual string ID3V2GetUserFrameLanguage(short index)
@@ -831,8 +766,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetUserFrameLanguage", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V2GetUserFrameLanguage(index);
-            return ret_val_;
+            return this.ocx.ID3V2GetUserFrameLanguage(index);
         }
 
         public virtual string ID3V2GetUserFrame(short index)
@@ -841,8 +775,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetUserFrame", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V2GetUserFrame(index);
-            return ret_val_;
+            return this.ocx.ID3V2GetUserFrame(index);
         }
 
         public virtual short ID3V2GetUserFrames()
@@ -851,8 +784,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetUserFrames", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V2GetUserFrames();
-            return ret_val_;
+            return this.ocx.ID3V2GetUserFrames();
         }
 
         /// <summary>
@@ -865,8 +797,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2SetUserText", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            short ret_val_ = this.ocx.ID3V2SetUserText(index, description, text);
-            return ret_val_;
+            return this.ocx.ID3V2SetUserText(index, description, text);
         }
 
         public virtual string ID3V2GetUserTextDescription(short index)
@@ -875,8 +806,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("ID3V2GetUserTextDescription", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.ID3V2GetUserTextDescription(index);
-            return ret_val_;
+            return this.ocx.ID3V2GetUserTextDescription(index);
         }
 
         public virtual string AACGetHeaderType()
@@ -885,8 +815,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AACGetHeaderType", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.AACGetHeaderType();
-            return ret_val_;
+            return this.ocx.AACGetHeaderType();
         }
 
         public virtual string AACGetProfile()
@@ -895,8 +824,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AACGetProfile", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.AACGetProfile();
-            return ret_val_;
+            return this.ocx.AACGetProfile();
         }
 
         public virtual string AACGetBitRateType()
@@ -905,8 +833,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AACGetBitRateType", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.AACGetBitRateType();
-            return ret_val_;
+            return this.ocx.AACGetBitRateType();
         }
 
         public virtual int AUDIOGetChannels()
@@ -915,8 +842,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AUDIOGetChannels", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.AUDIOGetChannels();
-            return ret_val_;
+            return this.ocx.AUDIOGetChannels();
         }
 
         public virtual float AUDIOGetDuration()
@@ -925,11 +851,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AUDIOGetDuration", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            // The explicit cast fixes this wrapper's return type as float whatever numeric type
-            // the COM member returns. A wider type would be narrowed to about 7 significant
-            // digits.
-            float ret_val_ = ((float)(this.ocx.AUDIOGetDuration()));
-            return ret_val_;
+            return this.ocx.AUDIOGetDuration();
         }
 
         public virtual int AUDIOGetSampleRate()
@@ -938,8 +860,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AUDIOGetSampleRate", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.AUDIOGetSampleRate();
-            return ret_val_;
+            return this.ocx.AUDIOGetSampleRate();
         }
 
         public virtual int AUDIOGetBitrate()
@@ -948,8 +869,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AUDIOGetBitrate", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.AUDIOGetBitrate();
-            return ret_val_;
+            return this.ocx.AUDIOGetBitrate();
         }
 
         public virtual string AUDIOGetChannelMode()
@@ -958,8 +878,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AUDIOGetChannelMode", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.AUDIOGetChannelMode();
-            return ret_val_;
+            return this.ocx.AUDIOGetChannelMode();
         }
 
         /// <summary>
@@ -973,8 +892,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AUDIOGetLastErrorNumber", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            int ret_val_ = this.ocx.AUDIOGetLastErrorNumber();
-            return ret_val_;
+            return this.ocx.AUDIOGetLastErrorNumber();
         }
 
         /// <summary>
@@ -987,8 +905,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AUDIOGetLastErrorText", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.AUDIOGetLastErrorText();
-            return ret_val_;
+            return this.ocx.AUDIOGetLastErrorText();
         }
 
         public virtual string AUDIOGetVersion()
@@ -997,8 +914,7 @@ namespace AxAUDIOGENIELib
             {
                 throw new AxHost.InvalidActiveXStateException("AUDIOGetVersion", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            string ret_val_ = this.ocx.AUDIOGetVersion();
-            return ret_val_;
+            return this.ocx.AUDIOGetVersion();
         }
     }
 }
