@@ -14,8 +14,7 @@ Public Class Mp3TranscoderAddIn
     End Sub
 
     Public Function TypeOfAddIn() As String Implements IPlugin.TypeOfAddIn
-        Dim Result As String = "format"
-        Return Result
+        Return "format"
     End Function
 
     Public ReadOnly Property Name As String Implements IPlugin.Name
@@ -61,13 +60,12 @@ Public Class Mp3TranscoderAddIn
     End Function
 
     Public Function GetSuffix() As String Implements IPlugin.GetSuffix
-        Dim Result As String = "mp3"
-        Return Result
+        Return "mp3"
     End Function
 
     Public Sub ShowConfig() Implements IPlugin.ShowConfig
-        Dim frmabout As New config
-        frmabout.Show()
+        Dim frmConfig As New config
+        frmConfig.Show()
     End Sub
 
     Public Sub About() Implements IPlugin.About
@@ -78,8 +76,7 @@ Public Class Mp3TranscoderAddIn
     End Sub
 
     Public Function GetFormatLong() As String Implements IPlugin.GetFormatLong
-        Dim Result As String = "MPEG-1 Audio Layer 3 (MP3)"
-        Return Result
+        Return "MPEG-1 Audio Layer 3 (MP3)"
     End Function
 
     ''' <summary>

@@ -18,8 +18,7 @@ Public Class MonkeyAudioPlugin
     End Sub
 
     Public Function TypeOfAddIn() As String Implements IPlugin.TypeOfAddIn
-        Dim addintype As String = "format"
-        Return addintype
+        Return "format"
     End Function
 
     Public ReadOnly Property Name() As String Implements IPlugin.Name
@@ -64,8 +63,7 @@ Public Class MonkeyAudioPlugin
     End Function
 
     Public Function GetSuffix() As String Implements IPlugin.GetSuffix
-        Dim Suffix As String = "ape"
-        Return Suffix
+        Return "ape"
     End Function
 
     Public Sub ShowConfig() Implements IPlugin.ShowConfig
@@ -83,8 +81,7 @@ Public Class MonkeyAudioPlugin
     End Sub
 
     Public Function GetFormatLong() As String Implements IPlugin.GetFormatLong
-        Dim LongName As String = "Monkeys Lossless Audio (APE)"
-        Return LongName
+        Return "Monkeys Lossless Audio (APE)"
     End Function
 
     ''' <summary>

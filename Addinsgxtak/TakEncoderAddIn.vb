@@ -8,8 +8,7 @@ Public Class TakEncoderAddIn
     End Sub
 
     Public Function TypeOfAddIn() As String Implements AddIns.Interfaces.IPlugin.TypeOfAddIn
-        Dim strPluginType As String = "format"
-        Return strPluginType
+        Return "format"
     End Function
 
     Public ReadOnly Property Name() As String Implements AddIns.Interfaces.IPlugin.Name
@@ -55,9 +54,7 @@ Public Class TakEncoderAddIn
     End Function
 
     Public Function GetSuffix() As String Implements AddIns.Interfaces.IFormat.GetSuffix
-        Dim myret As String
-        myret = "tak"
-        Return myret
+        Return "tak"
     End Function
 
     ''' <summary>
@@ -78,8 +75,7 @@ Public Class TakEncoderAddIn
     End Sub
 
     Public Function GetFormatLong() As String Implements AddIns.Interfaces.IFormat.GetFormatLong
-        Dim strback As String = "Tom's Lossless Audio (TAK)"
-        Return strback
+        Return "Tom's Lossless Audio (TAK)"
     End Function
 
     ''' <summary>
@@ -88,17 +84,17 @@ Public Class TakEncoderAddIn
     ''' </summary>
     Private Function CreateTAK() As String
         ' -overwrite lets a rerun replace an existing destination file.
-        Dim strThisGuy As String = " -e" & " -p" & My.Settings.TAK_Preset & " -overwrite "
+        Dim strOptions As String = " -e" & " -p" & My.Settings.TAK_Preset & " -overwrite "
         If My.Settings.TAK_Verify = True Then
-            strThisGuy &= " -v "
+            strOptions &= " -v "
         End If
         ' Exactly one of -wm1 or -wm0 is always passed.
         If My.Settings.TAK_Save = True Then
-            strThisGuy &= " -wm1 "
+            strOptions &= " -wm1 "
         Else
-            strThisGuy &= " -wm0 "
+            strOptions &= " -wm0 "
         End If
-        Return strThisGuy
+        Return strOptions
     End Function
 
 End Class

@@ -92,9 +92,7 @@ Public Class MusePackPlugin
     End Function
 
     Private Function CreateOGGRule() As String
-        Dim strRule As String
-        strRule = ""
-        Return strRule
+        Return ""
     End Function
 
 End Class

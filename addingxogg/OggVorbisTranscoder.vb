@@ -11,11 +11,7 @@ Public Class OggVorbisTranscoder
     End Sub
 
     Public Function TypeOfAddIn() As String Implements Interfaces.IPlugin.TypeOfAddIn
-        Dim ret As String
-
-        ret = "format"
-
-        Return ret
+        Return "format"
     End Function
 
     ReadOnly Property Name() As String Implements Interfaces.IPlugin.Name
@@ -49,9 +45,7 @@ Public Class OggVorbisTranscoder
     ''' command line.
     ''' </summary>
     Public Function processFile() As Boolean Implements Interfaces.IPlugin.processFile
-        Dim retVal As Boolean
         Dim cmdline As String
-        Dim ret As Integer
         Dim fileShell As String
         ' Turns off any error handler, so errors from Shell (such as a missing encoder) go to
         ' the caller.
@@ -62,19 +56,13 @@ Public Class OggVorbisTranscoder
         ' Both paths are quoted so spaces in them survive.
         cmdline = fileShell & "\Encoder\oggenc.exe " & CreateOGGRule() & " """ & sFile & """ -o """ & dFile & """"
         ' Wait is True, so this blocks until oggenc exits.
-        ret = Shell(cmdline, AppWinStyle.Hide, True)
+        Shell(cmdline, AppWinStyle.Hide, True)
 
-        retVal = IO.File.Exists(dFile)
-
-        Return retVal
+        Return IO.File.Exists(dFile)
     End Function
 
     Public Function GetSuffix() As String Implements Interfaces.IPlugin.GetSuffix
-        Dim tmp As String
-
-        tmp = "ogg"
-
-        Return tmp
+        Return "ogg"
     End Function
 
     Public Sub ShowConfig() Implements Interfaces.IPlugin.ShowConfig
@@ -93,11 +81,7 @@ Public Class OggVorbisTranscoder
     End Sub
 
     Public Function GetFormatLong() As String Implements Interfaces.IPlugin.GetFormatLong
-        Dim tmp As String
-
-        tmp = "Ogg Vorbis Audio (OGG)"
-
-        Return tmp
+        Return "Ogg Vorbis Audio (OGG)"
     End Function
 
     ''' <summary>

@@ -9,9 +9,7 @@ Public Class LpacAddIn
     End Sub
 
     Public Function TypeOfAddIn() As String Implements AddIns.Interfaces.IPlugin.TypeOfAddIn
-        Dim tmp As String
-        tmp = "format"
-        Return tmp
+        Return "format"
     End Function
 
     Public ReadOnly Property Name() As String Implements AddIns.Interfaces.IPlugin.Name
@@ -61,9 +59,7 @@ shellErrorHandler:
     ''' Extension has no leading dot.
     ''' </summary>
     Public Function GetSuffix() As String Implements AddIns.Interfaces.IPlugin.GetSuffix
-        Dim fdext As String
-        fdext = "pac"
-        Return fdext
+        Return "pac"
     End Function
 
     Public Sub ShowConfig() Implements AddIns.Interfaces.IPlugin.ShowConfig
@@ -80,19 +76,14 @@ shellErrorHandler:
     End Sub
 
     Public Function GetFormatLong() As String Implements AddIns.Interfaces.IPlugin.GetFormatLong
-        Dim fmtname As String
-        fmtname = "LPAC Lossless Audio Codec (PAC)"
-        Return fmtname
+        Return "LPAC Lossless Audio Codec (PAC)"
     End Function
 
     ''' <summary>
     ''' Returns an empty string, so no extra switches reach the command line.
     ''' </summary>
     Private Function CreateFlacRules() As String
-        Dim fRules As String
-        fRules = ""
-
-        Return fRules
+        Return ""
 
     End Function
 

@@ -15,8 +15,7 @@ Public Class MiniPlayerPlugin
     End Sub
 
     Public Function TypeOfAddIn() As String Implements IPlugin.TypeOfAddIn
-        Dim addInType As String = "process"
-        Return addInType
+        Return "process"
     End Function
 
     Public ReadOnly Property Name() As String Implements IPlugin.Name
@@ -72,8 +71,7 @@ Public Class MiniPlayerPlugin
     End Function
 
     Public Function GetSuffix() As String Implements IPlugin.GetSuffix
-        Dim suffix As String = "Mini Player Plugin"
-        Return suffix
+        Return "Mini Player Plugin"
     End Function
 
     Public Sub ShowConfig() Implements IPlugin.ShowConfig
@@ -88,12 +86,10 @@ Public Class MiniPlayerPlugin
     End Sub
 
     Public Function GetFormatLong() As String Implements IPlugin.GetFormatLong
-        Dim format As String = "Mini Player Plugin"
-        Return format
+        Return "Mini Player Plugin"
     End Function
 
     Private Function CreateOGGRule() As String
-        Dim rule As String = ""
-        Return rule
+        Return ""
     End Function
 End Class

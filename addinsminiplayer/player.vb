@@ -88,7 +88,7 @@ Public Class player
     Public Sub StopPlayer()
         ' The results are ignored, so this can also run when no stream or device exists, as on the
         ' first play or on closing.
-        Dim bResult As Boolean = Bass.BASS_ChannelStop(strm)
+        Bass.BASS_ChannelStop(strm)
         Bass.BASS_StreamFree(strm)
         Bass.BASS_Stop()
         Bass.BASS_Free()

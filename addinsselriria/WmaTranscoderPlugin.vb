@@ -103,11 +103,10 @@ Public Class WmaTranscoderPlugin
         End If
         ' VB sizes the array by its upper bound, so it holds 65537 bytes.
         Dim buffer(65536) As Byte
-        Dim result As Integer = 0
         ' Reading the decode stream is what feeds the attached encoder. The bytes in buffer are
         ' discarded, and the loop ends once the source is fully decoded.
         While (Un4seen.Bass.Bass.BASS_ChannelIsActive(stream0) = Un4seen.Bass.BASSActive.BASS_ACTIVE_PLAYING)
-            result = Un4seen.Bass.Bass.BASS_ChannelGetData(stream0, buffer, buffer.Length)
+            Un4seen.Bass.Bass.BASS_ChannelGetData(stream0, buffer, buffer.Length)
         End While
         ' Stopped only after decoding ends, so the output file receives all the data.
         encWMA.Stop()
@@ -139,9 +138,7 @@ Public Class WmaTranscoderPlugin
     End Sub
 
     Public Function GetFormatLong() As String Implements AddIns.Interfaces.IPlugin.GetFormatLong
-        Dim FormatLong As String = "Windows Media Audio (WMA)"
-
-        Return FormatLong
+        Return "Windows Media Audio (WMA)"
     End Function
 
 End Class

@@ -28,17 +28,12 @@ Public Class Decoder
 	End Property
 
 	Public Function processFile() As Boolean
-		Dim boolReturn As Boolean
-
 		' The paths are passed exactly as they were set, and no check is made here.
-		boolReturn = clsDec.initDecoder(sFile, dFile)
-		Return boolReturn
+		Return clsDec.initDecoder(sFile, dFile)
 	End Function
 
 	Public Function GetVersion() As String
-		Dim strVersion As String
-		strVersion = My.Application.Info.Version.ToString
-		Return strVersion
+		Return My.Application.Info.Version.ToString
 	End Function
 	''' <summary>
 	''' Progress is re-raised so that callers only subscribe to this class.

@@ -31,12 +31,10 @@ Public Class clsDecoder
 		BassNet.Registration("licensee@vendor.example", "YOUR-REGISTRATION-KEY")
 
 		Dim strFile As IO.FileInfo
-		Dim boolReturn As Boolean
 		strFile = My.Computer.FileSystem.GetFileInfo(strsFile)
 		InputFileName = strsFile
 		OutputFileName = strdFile
-		boolReturn = Decode()
-		Return boolReturn
+		Return Decode()
 	End Function
 
 	'----------------------------------------------------------------
@@ -112,11 +110,11 @@ Public Class clsDecoder
 	End Function
 
 	Public Function DecoderRKA(ByVal strTempFile As String) As Boolean
-		Dim srtRKAU, Stemp As String
+		Dim strRKAU, Stemp As String
 
-		srtRKAU = My.Application.Info.DirectoryPath & "\Encoder\" & "rkau.exe" & " "
+		strRKAU = My.Application.Info.DirectoryPath & "\Encoder\" & "rkau.exe" & " "
 		strTempFile = OutputFileName
-		Stemp = srtRKAU & " " & """" & InputFileName & """" & " " & """" & strTempFile & """"
+		Stemp = strRKAU & " " & """" & InputFileName & """" & " " & """" & strTempFile & """"
 
 		Shell(Stemp, AppWinStyle.Hide, True)
 		Return File.Exists(OutputFileName)
@@ -211,8 +209,7 @@ Public Class clsDecoder
 			w.Write(s, l)
 			' This is the share of bytes decoded so far. For example, position 441000 of length
 			' 882000 gives 50.
-			Dim zx As Integer = CInt((Bass.BASS_ChannelGetPosition(strm) / Bass.BASS_ChannelGetLength(strm)) * 100)
-			RaiseEvent Progress(zx)
+			RaiseEvent Progress(CInt((Bass.BASS_ChannelGetPosition(strm) / Bass.BASS_ChannelGetLength(strm)) * 100))
 		Loop
 
 		' close the writer
