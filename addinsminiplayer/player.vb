@@ -38,11 +38,10 @@ Public Class player
         Dim myname As String = lvFiles.SelectedItems(0).Text
         mFile = My.Computer.FileSystem.GetFileInfo(myname)
         mExt = LCase(mFile.Extension)
-        Dim guid = System.Guid.Empty
         ' BASS_Init is called on every play, so the previous device and stream must be freed
         ' first; BASS refuses to initialise a device that is already initialised.
         StopPlayer()
-        If Not Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_LATENCY, Me.Handle, guid) Then
+        If Not Bass.BASS_Init(-1, 44100, BASSInit.BASS_DEVICE_LATENCY, Me.Handle, Guid.Empty) Then
             lblFileStatus.Text = "Error init device."
             Return
         End If
